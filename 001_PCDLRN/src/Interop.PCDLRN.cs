@@ -1,0 +1,1016 @@
+namespace PCDLRN
+{
+    using System.Runtime.InteropServices;
+
+    [ClassInterface(ClassInterfaceType.None), TypeLibType(TypeLibTypeFlags.FHidden)]
+    public sealed class IMachineEvents_SinkHelper : IMachineEvents
+    {
+        public IMachineEvents_LearnHitEventHandler m_LearnHitDelegate;
+        public IMachineEvents_ExecuteHitEventHandler m_ExecuteHitDelegate;
+        public IMachineEvents_ErrorMsgEventHandler m_ErrorMsgDelegate;
+        public IMachineEvents_CommandEventHandler m_CommandDelegate;
+        public IMachineEvents_ReadoutEventHandler m_ReadoutDelegate;
+        public IMachineEvents_ExecuteManualScanHitEventHandler m_ExecuteManualScanHitDelegate;
+        public IMachineEvents_FeatureIDEventHandler m_FeatureIDDelegate;
+        public IMachineEvents_FeatureTypeEventHandler m_FeatureTypeDelegate;
+        public IMachineEvents_RMSEventHandler m_RMSDelegate;
+        public IMachineEvents_DistanceToTargetEventHandler m_DistanceToTargetDelegate;
+        public IMachineEvents_DistanceToClosestCADEventHandler m_DistanceToClosestCADDelegate;
+        public IMachineEvents_ReadoutExtEventHandler m_ReadoutExtDelegate;
+        public int m_dwCookie;
+        
+        public void LearnHit(double x, double y, double z, double i, double j, double k)
+        {
+            if (this.m_LearnHitDelegate != null)
+            {
+                this.m_LearnHitDelegate(x, y, z, i, j, k);
+                return;
+            }
+            return;
+        }
+        
+        public void ExecuteHit(double x, double y, double z, double i, double j, double k)
+        {
+            if (this.m_ExecuteHitDelegate != null)
+            {
+                this.m_ExecuteHitDelegate(x, y, z, i, j, k);
+                return;
+            }
+            return;
+        }
+        
+        public void ErrorMsg(string message, int code)
+        {
+            if (this.m_ErrorMsgDelegate != null)
+            {
+                this.m_ErrorMsgDelegate(message, code);
+                return;
+            }
+            return;
+        }
+        
+        public void Command(int code)
+        {
+            if (this.m_CommandDelegate != null)
+            {
+                this.m_CommandDelegate(code);
+                return;
+            }
+            return;
+        }
+
+        public void Readout(double x, double y, double z, double i, double j, double k)
+        {
+            if (this.m_ReadoutDelegate != null)
+            {
+                this.m_ReadoutDelegate(x, y, z, i, j, k);
+                return;
+            }
+            return;
+        }
+
+        public void ExecuteManualScanHit(double x, double y, double z, double i, double j, double k)
+        {
+            if (this.m_ExecuteManualScanHitDelegate != null)
+            {
+                this.m_ExecuteManualScanHitDelegate(x, y, z, i, j, k);
+                return;
+            }
+            return;
+        }
+
+        public void FeatureID(string id)
+        {
+            if (this.m_FeatureIDDelegate != null)
+            {
+                this.m_FeatureIDDelegate(id);
+                return;
+            }
+            return;
+        }
+
+        public void FeatureType(string type)
+        {
+            if (this.m_FeatureTypeDelegate != null)
+            {
+                this.m_FeatureTypeDelegate(type);
+                return;
+            }
+            return;
+        }
+
+        public void RMS(double rms)
+        {
+            if (this.m_RMSDelegate != null)
+            {
+                this.m_RMSDelegate(rms);
+                return;
+            }
+            return;
+        }
+
+        public void DistanceToTarget(double first, double second, double third, double fourth, double fifth)
+        {
+            if (this.m_DistanceToTargetDelegate != null)
+            {
+                this.m_DistanceToTargetDelegate(first, second, third, fourth, fifth);
+                return;
+            }
+            return;
+        }
+
+        public void DistanceToClosestCAD(double first, double second, double third, double fourth, double fifth)
+        {
+            if (this.m_DistanceToClosestCADDelegate != null)
+            {
+                this.m_DistanceToClosestCADDelegate(first, second, third, fourth, fifth);
+                return;
+            }
+            return;
+        }
+
+        public void ReadoutExt(double first, double second, double third)
+        {
+            if (this.m_ReadoutExtDelegate != null)
+            {
+                this.m_ReadoutExtDelegate(first, second, third);
+                return;
+            }
+            return;
+        }
+
+        internal IMachineEvents_SinkHelper()
+        {
+            this.m_dwCookie = 0;
+            this.m_LearnHitDelegate = null;
+            this.m_ExecuteHitDelegate = null;
+            this.m_ErrorMsgDelegate = null;
+            this.m_CommandDelegate = null;
+            this.m_ReadoutDelegate = null;
+            this.m_ExecuteManualScanHitDelegate = null;
+            this.m_FeatureIDDelegate = null;
+            this.m_FeatureTypeDelegate = null;
+            this.m_RMSDelegate = null;
+            this.m_DistanceToTargetDelegate = null;
+            this.m_DistanceToClosestCADDelegate = null;
+            this.m_ReadoutExtDelegate = null;
+        }
+    }
+  
+    internal sealed partial class IMachineEvents_EventProvider : IMachineEvents_Event, System.IDisposable
+    {
+        private System.Runtime.InteropServices.ComTypes.IConnectionPointContainer m_ConnectionPointContainer;
+        private System.Collections.ArrayList m_aEventSinkHelpers;
+        private System.Runtime.InteropServices.ComTypes.IConnectionPoint m_ConnectionPoint;
+
+        private void Init()
+        {
+            System.Runtime.InteropServices.ComTypes.IConnectionPoint point;
+            System.Guid gUID = new System.Guid(new byte[] { 5, 0x54, 0x55, 0x72, 3, 0xec, 0xd1, 0x11, 0x94, 0xc4, 0, 0x60, 8, 0x40, 0x43, 0xb5 });
+            this.m_ConnectionPointContainer.FindConnectionPoint(ref gUID, out point);
+            this.m_ConnectionPoint = (System.Runtime.InteropServices.ComTypes.IConnectionPoint) point;
+            this.m_aEventSinkHelpers = new System.Collections.ArrayList();
+        }
+        
+        public void add_LearnHit(IMachineEvents_LearnHitEventHandler handler)
+        {
+            IMachineEvents_SinkHelper NewSink;
+            int cookie;
+            bool lockTaken = false;
+            try
+            {
+                System.Threading.Monitor.Enter(this, ref lockTaken);
+                if (this.m_ConnectionPoint == null)
+                {
+                    this.Init();
+                }
+                NewSink = new IMachineEvents_SinkHelper();
+                cookie = 0;
+                this.m_ConnectionPoint.Advise(NewSink, out cookie);
+                NewSink.m_dwCookie = cookie;
+                NewSink.m_LearnHitDelegate = handler;
+                this.m_aEventSinkHelpers.Add(NewSink);
+            }
+            finally
+            {
+                if (lockTaken)
+                {
+                    System.Threading.Monitor.Exit(this);
+                }
+            }
+            return;
+        }
+        
+        public void remove_LearnHit(IMachineEvents_LearnHitEventHandler handler)
+        {
+            bool lockTaken = false;
+            try
+            {
+                System.Threading.Monitor.Enter(this, ref lockTaken);
+                if (this.m_aEventSinkHelpers != null)
+                {
+                    int count = this.m_aEventSinkHelpers.Count;
+                    for (int i = 0; i < count; i++)
+                    {
+                        IMachineEvents_SinkHelper sink = (IMachineEvents_SinkHelper) this.m_aEventSinkHelpers[i];
+                        if (sink.m_LearnHitDelegate != null)
+                        {
+                            if (((System.Delegate) sink.m_LearnHitDelegate).Equals(handler))
+                            {
+                                this.m_aEventSinkHelpers.RemoveAt(i);
+                                this.m_ConnectionPoint.Unadvise(sink.m_dwCookie);
+                                if (count <= 1)
+                                {
+                                    System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
+                                    this.m_ConnectionPoint = null;
+                                    this.m_aEventSinkHelpers = null;
+                                }
+                                break;
+                            }
+                        }
+                    }
+                }
+            }
+            finally
+            {
+                if (lockTaken)
+                {
+                    System.Threading.Monitor.Exit(this);
+                }
+            }
+            return;
+        }
+        
+        public void add_ExecuteHit(IMachineEvents_ExecuteHitEventHandler handler)
+        {
+            IMachineEvents_SinkHelper NewSink;
+            int cookie;
+            bool lockTaken = false;
+            try
+            {
+                System.Threading.Monitor.Enter(this, ref lockTaken);
+                if (this.m_ConnectionPoint == null)
+                {
+                    this.Init();
+                }
+                NewSink = new IMachineEvents_SinkHelper();
+                cookie = 0;
+                this.m_ConnectionPoint.Advise(NewSink, out cookie);
+                NewSink.m_dwCookie = cookie;
+                NewSink.m_ExecuteHitDelegate = handler;
+                this.m_aEventSinkHelpers.Add(NewSink);
+            }
+            finally
+            {
+                if (lockTaken)
+                {
+                    System.Threading.Monitor.Exit(this);
+                }
+            }
+            return;
+        }
+        
+        public void remove_ExecuteHit(IMachineEvents_ExecuteHitEventHandler handler)
+        {
+            bool lockTaken = false;
+            try
+            {
+                System.Threading.Monitor.Enter(this, ref lockTaken);
+                if (this.m_aEventSinkHelpers != null)
+                {
+                    int count = this.m_aEventSinkHelpers.Count;
+                    for (int i = 0; i < count; i++)
+                    {
+                        IMachineEvents_SinkHelper sink = (IMachineEvents_SinkHelper) this.m_aEventSinkHelpers[i];
+                        if (sink.m_ExecuteHitDelegate != null)
+                        {
+                            if (((System.Delegate) sink.m_ExecuteHitDelegate).Equals(handler))
+                            {
+                                this.m_aEventSinkHelpers.RemoveAt(i);
+                                this.m_ConnectionPoint.Unadvise(sink.m_dwCookie);
+                                if (count <= 1)
+                                {
+                                    System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
+                                    this.m_ConnectionPoint = null;
+                                    this.m_aEventSinkHelpers = null;
+                                }
+                                break;
+                            }
+                        }
+                    }
+                }
+            }
+            finally
+            {
+                if (lockTaken)
+                {
+                    System.Threading.Monitor.Exit(this);
+                }
+            }
+            return;
+        }               
+        
+        public void add_ErrorMsg(IMachineEvents_ErrorMsgEventHandler handler)
+        {
+            IMachineEvents_SinkHelper NewSink;
+            int cookie;
+            bool lockTaken = false;
+            try
+            {
+                System.Threading.Monitor.Enter(this, ref lockTaken);
+                if (this.m_ConnectionPoint == null)
+                {
+                    this.Init();
+                }
+                NewSink = new IMachineEvents_SinkHelper();
+                cookie = 0;
+                this.m_ConnectionPoint.Advise(NewSink, out cookie);
+                NewSink.m_dwCookie = cookie;
+                NewSink.m_ErrorMsgDelegate = handler;
+                this.m_aEventSinkHelpers.Add(NewSink);
+            }
+            finally
+            {
+                if (lockTaken)
+                {
+                    System.Threading.Monitor.Exit(this);
+                }
+            }
+            return;
+        }
+        
+        public void remove_ErrorMsg(IMachineEvents_ErrorMsgEventHandler handler)
+        {
+            bool lockTaken = false;
+            try
+            {
+                System.Threading.Monitor.Enter(this, ref lockTaken);
+                if (this.m_aEventSinkHelpers != null)
+                {
+                    int count = this.m_aEventSinkHelpers.Count;
+                    for (int i = 0; i < count; i++)
+                    {
+                        IMachineEvents_SinkHelper sink = (IMachineEvents_SinkHelper) this.m_aEventSinkHelpers[i];
+                        if (sink.m_ErrorMsgDelegate != null)
+                        {
+                            if (((System.Delegate) sink.m_ErrorMsgDelegate).Equals(handler))
+                            {
+                                this.m_aEventSinkHelpers.RemoveAt(i);
+                                this.m_ConnectionPoint.Unadvise(sink.m_dwCookie);
+                                if (count <= 1)
+                                {
+                                    System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
+                                    this.m_ConnectionPoint = null;
+                                    this.m_aEventSinkHelpers = null;
+                                }
+                                break;
+                            }
+                        }
+                    }
+                }
+            }
+            finally
+            {
+                if (lockTaken)
+                {
+                    System.Threading.Monitor.Exit(this);
+                }
+            }
+            return;
+        }
+        
+        public void add_Command(IMachineEvents_CommandEventHandler handler)
+        {
+            IMachineEvents_SinkHelper NewSink;
+            int cookie;
+            bool lockTaken = false;
+            try
+            {
+                System.Threading.Monitor.Enter(this, ref lockTaken);
+                if (this.m_ConnectionPoint == null)
+                {
+                    this.Init();
+                }
+                NewSink = new IMachineEvents_SinkHelper();
+                cookie = 0;
+                this.m_ConnectionPoint.Advise(NewSink, out cookie);
+                NewSink.m_dwCookie = cookie;
+                NewSink.m_CommandDelegate = handler;
+                this.m_aEventSinkHelpers.Add(NewSink);
+            }
+            finally
+            {
+                if (lockTaken)
+                {
+                    System.Threading.Monitor.Exit(this);
+                }
+            }
+            return;
+        }
+        
+        public void remove_Command(IMachineEvents_CommandEventHandler handler)
+        {
+            bool lockTaken = false;
+            try
+            {
+                System.Threading.Monitor.Enter(this, ref lockTaken);
+                if (this.m_aEventSinkHelpers != null)
+                {
+                    int count = this.m_aEventSinkHelpers.Count;
+                    for (int i = 0; i < count; i++)
+                    {
+                        IMachineEvents_SinkHelper sink = (IMachineEvents_SinkHelper) this.m_aEventSinkHelpers[i];
+                        if (sink.m_CommandDelegate != null)
+                        {
+                            if (((System.Delegate) sink.m_CommandDelegate).Equals(handler))
+                            {
+                                this.m_aEventSinkHelpers.RemoveAt(i);
+                                this.m_ConnectionPoint.Unadvise(sink.m_dwCookie);
+                                if (count <= 1)
+                                {
+                                    System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
+                                    this.m_ConnectionPoint = null;
+                                    this.m_aEventSinkHelpers = null;
+                                }
+                                break;
+                            }
+                        }
+                    }
+                }
+            }
+            finally
+            {
+                if (lockTaken)
+                {
+                    System.Threading.Monitor.Exit(this);
+                }
+            }
+            return;
+        }
+        
+        public void add_Readout(IMachineEvents_ReadoutEventHandler handler)
+        {
+            IMachineEvents_SinkHelper NewSink;
+            int cookie;
+            bool lockTaken = false;
+            try
+            {
+                System.Threading.Monitor.Enter(this, ref lockTaken);
+                if (this.m_ConnectionPoint == null)
+                {
+                    this.Init();
+                }
+                NewSink = new IMachineEvents_SinkHelper();
+                cookie = 0;
+                this.m_ConnectionPoint.Advise(NewSink, out cookie);
+                NewSink.m_dwCookie = cookie;
+                NewSink.m_ReadoutDelegate = handler;
+                this.m_aEventSinkHelpers.Add(NewSink);
+            }
+            finally
+            {
+                if (lockTaken)
+                {
+                    System.Threading.Monitor.Exit(this);
+                }
+            }
+            return;
+        }
+        
+        public void remove_Readout(IMachineEvents_ReadoutEventHandler handler)
+        {
+            bool lockTaken = false;
+            try
+            {
+                System.Threading.Monitor.Enter(this, ref lockTaken);
+                if (this.m_aEventSinkHelpers != null)
+                {
+                    int count = this.m_aEventSinkHelpers.Count;
+                    for (int i = 0; i < count; i++)
+                    {
+                        IMachineEvents_SinkHelper sink = (IMachineEvents_SinkHelper) this.m_aEventSinkHelpers[i];
+                        if (sink.m_ReadoutDelegate != null)
+                        {
+                            if (((System.Delegate) sink.m_ReadoutDelegate).Equals(handler))
+                            {
+                                this.m_aEventSinkHelpers.RemoveAt(i);
+                                this.m_ConnectionPoint.Unadvise(sink.m_dwCookie);
+                                if (count <= 1)
+                                {
+                                    System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
+                                    this.m_ConnectionPoint = null;
+                                    this.m_aEventSinkHelpers = null;
+                                }
+                                break;
+                            }
+                        }
+                    }
+                }
+            }
+            finally
+            {
+                if (lockTaken)
+                {
+                    System.Threading.Monitor.Exit(this);
+                }
+            }
+            return;
+        }
+        
+        public void add_ExecuteManualScanHit(IMachineEvents_ExecuteManualScanHitEventHandler handler)
+        {
+            IMachineEvents_SinkHelper NewSink;
+            int cookie;
+            bool lockTaken = false;
+            try
+            {
+                System.Threading.Monitor.Enter(this, ref lockTaken);
+                if (this.m_ConnectionPoint == null)
+                {
+                    this.Init();
+                }
+                NewSink = new IMachineEvents_SinkHelper();
+                cookie = 0;
+                this.m_ConnectionPoint.Advise(NewSink, out cookie);
+                NewSink.m_dwCookie = cookie;
+                NewSink.m_ExecuteManualScanHitDelegate = handler;
+                this.m_aEventSinkHelpers.Add(NewSink);
+            }
+            finally
+            {
+                if (lockTaken)
+                {
+                    System.Threading.Monitor.Exit(this);
+                }
+            }
+            return;
+        }
+        
+        public void remove_ExecuteManualScanHit(IMachineEvents_ExecuteManualScanHitEventHandler handler)
+        {
+            bool lockTaken = false;
+            try
+            {
+                System.Threading.Monitor.Enter(this, ref lockTaken);
+                if (this.m_aEventSinkHelpers != null)
+                {
+                    int count = this.m_aEventSinkHelpers.Count;
+                    for (int i = 0; i < count; i++)
+                    {
+                        IMachineEvents_SinkHelper sink = (IMachineEvents_SinkHelper) this.m_aEventSinkHelpers[i];
+                        if (sink.m_ExecuteManualScanHitDelegate != null)
+                        {
+                            if (((System.Delegate) sink.m_ExecuteManualScanHitDelegate).Equals(handler))
+                            {
+                                this.m_aEventSinkHelpers.RemoveAt(i);
+                                this.m_ConnectionPoint.Unadvise(sink.m_dwCookie);
+                                if (count <= 1)
+                                {
+                                    System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
+                                    this.m_ConnectionPoint = null;
+                                    this.m_aEventSinkHelpers = null;
+                                }
+                                break;
+                            }
+                        }
+                    }
+                }
+            }
+            finally
+            {
+                if (lockTaken)
+                {
+                    System.Threading.Monitor.Exit(this);
+                }
+            }
+            return;
+        }
+        
+        public void add_FeatureID(IMachineEvents_FeatureIDEventHandler handler)
+        {
+            IMachineEvents_SinkHelper NewSink;
+            int cookie;
+            bool lockTaken = false;
+            try
+            {
+                System.Threading.Monitor.Enter(this, ref lockTaken);
+                if (this.m_ConnectionPoint == null)
+                {
+                    this.Init();
+                }
+                NewSink = new IMachineEvents_SinkHelper();
+                cookie = 0;
+                this.m_ConnectionPoint.Advise(NewSink, out cookie);
+                NewSink.m_dwCookie = cookie;
+                NewSink.m_FeatureIDDelegate = handler;
+                this.m_aEventSinkHelpers.Add(NewSink);
+            }
+            finally
+            {
+                if (lockTaken)
+                {
+                    System.Threading.Monitor.Exit(this);
+                }
+            }
+            return;
+        }
+        
+        public void remove_FeatureID(IMachineEvents_FeatureIDEventHandler handler)
+        {
+            bool lockTaken = false;
+            try
+            {
+                System.Threading.Monitor.Enter(this, ref lockTaken);
+                if (this.m_aEventSinkHelpers != null)
+                {
+                    int count = this.m_aEventSinkHelpers.Count;
+                    for (int i = 0; i < count; i++)
+                    {
+                        IMachineEvents_SinkHelper sink = (IMachineEvents_SinkHelper) this.m_aEventSinkHelpers[i];
+                        if (sink.m_FeatureIDDelegate != null)
+                        {
+                            if (((System.Delegate) sink.m_FeatureIDDelegate).Equals(handler))
+                            {
+                                this.m_aEventSinkHelpers.RemoveAt(i);
+                                this.m_ConnectionPoint.Unadvise(sink.m_dwCookie);
+                                if (count <= 1)
+                                {
+                                    System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
+                                    this.m_ConnectionPoint = null;
+                                    this.m_aEventSinkHelpers = null;
+                                }
+                                break;
+                            }
+                        }
+                    }
+                }
+            }
+            finally
+            {
+                if (lockTaken)
+                {
+                    System.Threading.Monitor.Exit(this);
+                }
+            }
+            return;
+        }
+        
+        public void add_FeatureType(IMachineEvents_FeatureTypeEventHandler handler)
+        {
+            IMachineEvents_SinkHelper NewSink;
+            int cookie;
+            bool lockTaken = false;
+            try
+            {
+                System.Threading.Monitor.Enter(this, ref lockTaken);
+                if (this.m_ConnectionPoint == null)
+                {
+                    this.Init();
+                }
+                NewSink = new IMachineEvents_SinkHelper();
+                cookie = 0;
+                this.m_ConnectionPoint.Advise(NewSink, out cookie);
+                NewSink.m_dwCookie = cookie;
+                NewSink.m_FeatureTypeDelegate = handler;
+                this.m_aEventSinkHelpers.Add(NewSink);
+            }
+            finally
+            {
+                if (lockTaken)
+                {
+                    System.Threading.Monitor.Exit(this);
+                }
+            }
+            return;
+        }
+        
+        public void remove_FeatureType(IMachineEvents_FeatureTypeEventHandler handler)
+        {
+            bool lockTaken = false;
+            try
+            {
+                System.Threading.Monitor.Enter(this, ref lockTaken);
+                if (this.m_aEventSinkHelpers != null)
+                {
+                    int count = this.m_aEventSinkHelpers.Count;
+                    for (int i = 0; i < count; i++)
+                    {
+                        IMachineEvents_SinkHelper sink = (IMachineEvents_SinkHelper) this.m_aEventSinkHelpers[i];
+                        if (sink.m_FeatureTypeDelegate != null)
+                        {
+                            if (((System.Delegate) sink.m_FeatureTypeDelegate).Equals(handler))
+                            {
+                                this.m_aEventSinkHelpers.RemoveAt(i);
+                                this.m_ConnectionPoint.Unadvise(sink.m_dwCookie);
+                                if (count <= 1)
+                                {
+                                    System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
+                                    this.m_ConnectionPoint = null;
+                                    this.m_aEventSinkHelpers = null;
+                                }
+                                break;
+                            }
+                        }
+                    }
+                }
+            }
+            finally
+            {
+                if (lockTaken)
+                {
+                    System.Threading.Monitor.Exit(this);
+                }
+            }
+            return;
+        }
+        
+        public void add_RMS(IMachineEvents_RMSEventHandler handler)
+        {
+            IMachineEvents_SinkHelper NewSink;
+            int cookie;
+            bool lockTaken = false;
+            try
+            {
+                System.Threading.Monitor.Enter(this, ref lockTaken);
+                if (this.m_ConnectionPoint == null)
+                {
+                    this.Init();
+                }
+                NewSink = new IMachineEvents_SinkHelper();
+                cookie = 0;
+                this.m_ConnectionPoint.Advise(NewSink, out cookie);
+                NewSink.m_dwCookie = cookie;
+                NewSink.m_RMSDelegate = handler;
+                this.m_aEventSinkHelpers.Add(NewSink);
+            }
+            finally
+            {
+                if (lockTaken)
+                {
+                    System.Threading.Monitor.Exit(this);
+                }
+            }
+            return;
+        }
+        
+        public void remove_RMS(IMachineEvents_RMSEventHandler handler)
+        {
+            bool lockTaken = false;
+            try
+            {
+                System.Threading.Monitor.Enter(this, ref lockTaken);
+                if (this.m_aEventSinkHelpers != null)
+                {
+                    int count = this.m_aEventSinkHelpers.Count;
+                    for (int i = 0; i < count; i++)
+                    {
+                        IMachineEvents_SinkHelper sink = (IMachineEvents_SinkHelper) this.m_aEventSinkHelpers[i];
+                        if (sink.m_RMSDelegate != null)
+                        {
+                            if (((System.Delegate) sink.m_RMSDelegate).Equals(handler))
+                            {
+                                this.m_aEventSinkHelpers.RemoveAt(i);
+                                this.m_ConnectionPoint.Unadvise(sink.m_dwCookie);
+                                if (count <= 1)
+                                {
+                                    System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
+                                    this.m_ConnectionPoint = null;
+                                    this.m_aEventSinkHelpers = null;
+                                }
+                                break;
+                            }
+                        }
+                    }
+                }
+            }
+            finally
+            {
+                if (lockTaken)
+                {
+                    System.Threading.Monitor.Exit(this);
+                }
+            }
+            return;
+        }
+        
+        public void add_DistanceToTarget(IMachineEvents_DistanceToTargetEventHandler handler)
+        {
+            IMachineEvents_SinkHelper NewSink;
+            int cookie;
+            bool lockTaken = false;
+            try
+            {
+                System.Threading.Monitor.Enter(this, ref lockTaken);
+                if (this.m_ConnectionPoint == null)
+                {
+                    this.Init();
+                }
+                NewSink = new IMachineEvents_SinkHelper();
+                cookie = 0;
+                this.m_ConnectionPoint.Advise(NewSink, out cookie);
+                NewSink.m_dwCookie = cookie;
+                NewSink.m_DistanceToTargetDelegate = handler;
+                this.m_aEventSinkHelpers.Add(NewSink);
+            }
+            finally
+            {
+                if (lockTaken)
+                {
+                    System.Threading.Monitor.Exit(this);
+                }
+            }
+            return;
+        }
+        
+        public void remove_DistanceToTarget(IMachineEvents_DistanceToTargetEventHandler handler)
+        {
+            bool lockTaken = false;
+            try
+            {
+                System.Threading.Monitor.Enter(this, ref lockTaken);
+                if (this.m_aEventSinkHelpers != null)
+                {
+                    int count = this.m_aEventSinkHelpers.Count;
+                    for (int i = 0; i < count; i++)
+                    {
+                        IMachineEvents_SinkHelper sink = (IMachineEvents_SinkHelper) this.m_aEventSinkHelpers[i];
+                        if (sink.m_DistanceToTargetDelegate != null)
+                        {
+                            if (((System.Delegate) sink.m_DistanceToTargetDelegate).Equals(handler))
+                            {
+                                this.m_aEventSinkHelpers.RemoveAt(i);
+                                this.m_ConnectionPoint.Unadvise(sink.m_dwCookie);
+                                if (count <= 1)
+                                {
+                                    System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
+                                    this.m_ConnectionPoint = null;
+                                    this.m_aEventSinkHelpers = null;
+                                }
+                                break;
+                            }
+                        }
+                    }
+                }
+            }
+            finally
+            {
+                if (lockTaken)
+                {
+                    System.Threading.Monitor.Exit(this);
+                }
+            }
+            return;
+        }
+        
+        public void add_DistanceToClosestCAD(IMachineEvents_DistanceToClosestCADEventHandler handler)
+        {
+            IMachineEvents_SinkHelper NewSink;
+            int cookie;
+            bool lockTaken = false;
+            try
+            {
+                System.Threading.Monitor.Enter(this, ref lockTaken);
+                if (this.m_ConnectionPoint == null)
+                {
+                    this.Init();
+                }
+                NewSink = new IMachineEvents_SinkHelper();
+                cookie = 0;
+                this.m_ConnectionPoint.Advise(NewSink, out cookie);
+                NewSink.m_dwCookie = cookie;
+                NewSink.m_DistanceToClosestCADDelegate = handler;
+                this.m_aEventSinkHelpers.Add(NewSink);
+            }
+            finally
+            {
+                if (lockTaken)
+                {
+                    System.Threading.Monitor.Exit(this);
+                }
+            }
+            return;
+        }
+        
+        public void remove_DistanceToClosestCAD(IMachineEvents_DistanceToClosestCADEventHandler handler)
+        {
+            bool lockTaken = false;
+            try
+            {
+                System.Threading.Monitor.Enter(this, ref lockTaken);
+                if (this.m_aEventSinkHelpers != null)
+                {
+                    int count = this.m_aEventSinkHelpers.Count;
+                    for (int i = 0; i < count; i++)
+                    {
+                        IMachineEvents_SinkHelper sink = (IMachineEvents_SinkHelper) this.m_aEventSinkHelpers[i];
+                        if (sink.m_DistanceToClosestCADDelegate != null)
+                        {
+                            if (((System.Delegate) sink.m_DistanceToClosestCADDelegate).Equals(handler))
+                            {
+                                this.m_aEventSinkHelpers.RemoveAt(i);
+                                this.m_ConnectionPoint.Unadvise(sink.m_dwCookie);
+                                if (count <= 1)
+                                {
+                                    System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
+                                    this.m_ConnectionPoint = null;
+                                    this.m_aEventSinkHelpers = null;
+                                }
+                                break;
+                            }
+                        }
+                    }
+                }
+            }
+            finally
+            {
+                if (lockTaken)
+                {
+                    System.Threading.Monitor.Exit(this);
+                }
+            }
+            return;
+        }
+        
+        public void add_ReadoutExt(IMachineEvents_ReadoutExtEventHandler handler)
+        {
+            IMachineEvents_SinkHelper NewSink;
+            int cookie;
+            bool lockTaken = false;
+            try
+            {
+                System.Threading.Monitor.Enter(this, ref lockTaken);
+                if (this.m_ConnectionPoint == null)
+                {
+                    this.Init();
+                }
+                NewSink = new IMachineEvents_SinkHelper();
+                cookie = 0;
+                this.m_ConnectionPoint.Advise(NewSink, out cookie);
+                NewSink.m_dwCookie = cookie;
+                NewSink.m_ReadoutExtDelegate = handler;
+                this.m_aEventSinkHelpers.Add(NewSink);
+            }
+            finally
+            {
+                if (lockTaken)
+                {
+                    System.Threading.Monitor.Exit(this);
+                }
+            }
+            return;
+        }
+        
+        public void remove_ReadoutExt(IMachineEvents_ReadoutExtEventHandler handler)
+        {
+            bool lockTaken = false;
+            try
+            {
+                System.Threading.Monitor.Enter(this, ref lockTaken);
+                if (this.m_aEventSinkHelpers != null)
+                {
+                    int count = this.m_aEventSinkHelpers.Count;
+                    for (int i = 0; i < count; i++)
+                    {
+                        IMachineEvents_SinkHelper sink = (IMachineEvents_SinkHelper) this.m_aEventSinkHelpers[i];
+                        if (sink.m_ReadoutExtDelegate != null)
+                        {
+                            if (((System.Delegate) sink.m_ReadoutExtDelegate).Equals(handler))
+                            {
+                                this.m_aEventSinkHelpers.RemoveAt(i);
+                                this.m_ConnectionPoint.Unadvise(sink.m_dwCookie);
+                                if (count <= 1)
+                                {
+                                    System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
+                                    this.m_ConnectionPoint = null;
+                                    this.m_aEventSinkHelpers = null;
+                                }
+                                break;
+                            }
+                        }
+                    }
+                }
+            }
+            finally
+            {
+                if (lockTaken)
+                {
+                    System.Threading.Monitor.Exit(this);
+                }
+            }
+            return;
+        }
+        
+        public IMachineEvents_EventProvider(object container)
+        {
+            this.m_ConnectionPointContainer = (System.Runtime.InteropServices.ComTypes.IConnectionPointContainer) container;            
+            return;
+        }
+        
+        public void Dispose()
+        {
+            this.Finalize();
+            System.GC.SuppressFinalize(this);
+            return;
+        }
+    }
+}

@@ -1,0 +1,24 @@
+namespace PCDLRN
+{
+    public enum RPROGOPTIONSTYPE
+    {
+        PCD_AUTOTIPSELECT = 1,
+        PCD_AUTOPREHIT = 2,
+        PCD_ISONLINE = 3,
+        PCD_AUTOPROJREFPLANE = 4,
+        PCD_ISARMTYPECMM = 5,
+        PCD_HASINDEXPH9 = 6,
+        PCD_HASINDEXROTTABLE = 7,
+        PCD_DISPSPEEDS = 8,
+        PCD_HASMANPH9 = 9,
+        PCD_HASPHS = 10,
+        PCD_HASMANROTTABLE = 11,
+        PCD_HASROTTABLE = 12,
+        PCD_HASPH9 = 13,
+        PCD_ENDKEY = 16,
+        PCD_EXTSHEETMETAL = 32,
+        PCD_FLYMODE = 64,
+        PCD_TABLEAVOIDANCE = 128,
+        PCD_USEDIMCOLORS = 256,
+    }
+}

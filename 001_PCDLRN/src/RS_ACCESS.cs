@@ -1,0 +1,8 @@
+namespace PCDLRN
+{
+    public enum RS_ACCESS
+    {
+        RSA_ADMINISTRATOR = 0,
+        RSA_USER = 1,
+    }
+}
