@@ -266,5 +266,7 @@ namespace PCDLRN
         [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [System.Runtime.InteropServices.DispIdAttribute(88)]
         bool PartProgramMirror2([System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)] string szPartProgramPathName, [System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)] string szTargetProgramPathName, [System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)] string szReferencePathName, PAXISTYPE PartMirrorAxix, RPT_MIRROR_OPT ReporingMirrorOption, PAXISTYPE MachineMirrorAxis, bool DoNotMirrorCAD);
+        
+        bool Visible { get; set; }
     }
 }

@@ -94,6 +94,18 @@ namespace PCDLRN
         public virtual extern void DeletePoint();
         [MethodImpl(MethodImplOptions.InternalCall), PreserveSig, DispId(12)]
         public virtual extern void PressDone();
+        public virtual extern event IMachineEvents_LearnHitEventHandler LearnHit;
+        public virtual extern event IMachineEvents_ExecuteHitEventHandler ExecuteHit;
+        public virtual extern event IMachineEvents_ErrorMsgEventHandler ErrorMsg;
+        public virtual extern event IMachineEvents_CommandEventHandler Command;
+        public virtual extern event IMachineEvents_ReadoutEventHandler Readout;
+        public virtual extern event IMachineEvents_ExecuteManualScanHitEventHandler ExecuteManualScanHit;
+        public virtual extern event IMachineEvents_FeatureIDEventHandler FeatureID;
+        public virtual extern event IMachineEvents_FeatureTypeEventHandler FeatureType;
+        public virtual extern event IMachineEvents_RMSEventHandler RMS;
+        public virtual extern event IMachineEvents_DistanceToTargetEventHandler DistanceToTarget;
+        public virtual extern event IMachineEvents_DistanceToClosestCADEventHandler DistanceToClosestCAD;
+        public virtual extern event IMachineEvents_ReadoutExtEventHandler ReadoutExt;
     }
 
     [DefaultMember("_Item"), ComImport, TypeLibType((short) 2), ClassInterface(ClassInterfaceType.None), Guid("72555409-EC03-11D1-94C4-0060084043B5")]

@@ -100,7 +100,7 @@ namespace PCDLRN {
         ///</summary>
         [System.Runtime.InteropServices.DispIdAttribute(13)]
         [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        void OnReadCncVar([System.Runtime.InteropServices.InAttribute()] int index, out double pval) ;
+        void OnReadCncVar([System.Runtime.InteropServices.InAttribute()] int index, ref double pval) ;
         
         /// <summary>
         ///Native declaration for method 'OnGuess'.
