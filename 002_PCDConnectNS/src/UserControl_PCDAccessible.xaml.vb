@@ -16,7 +16,12 @@ Partial Public Class UserControl_PCDAccessible
     Public Sub New()
         ' This call is required by the designer.
         InitializeComponent()
+        dispatcherTimer.Interval = TimeSpan.FromSeconds(1)
+        AddHandler dispatcherTimer.Tick, AddressOf dispatcherTimer_Tick
+        dispatcherTimer.Start()
     End Sub
+
+    Private dispatcherTimer As New DispatcherTimer()
 
     ''' <summary>
     ''' Shared across all instances of this control. It is an auto property, so changes raise no
@@ -25,6 +30,9 @@ Partial Public Class UserControl_PCDAccessible
     Shared Property IsPCDProcessAccessibleFromAutomation As Boolean
 
     Private Sub dispatcherTimer_Tick(ByVal sender As Object, ByVal e As EventArgs)
+        If IsPCDProcessAccessibleFromAutomation Then
+            RaiseBlinkEvent()
+        End If
     End Sub
 
     ''' <summary>

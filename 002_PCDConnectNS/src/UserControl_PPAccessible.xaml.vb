@@ -16,13 +16,27 @@ Partial Public Class UserControl_PPAccessible
     Public Sub New()
         ' This call is required by the designer.
         InitializeComponent()
+        dispatcherTimer.Interval = TimeSpan.FromSeconds(1)
+        AddHandler dispatcherTimer.Tick, AddressOf dispatcherTimer_Tick
+        dispatcherTimer.Start()
     End Sub
+
+    Private dispatcherTimer As New DispatcherTimer()
 
     ''' <summary>
     ''' Shared, so all instances of this control see one value. It is an auto property, so
     ''' changes raise no PropertyChanged.
     ''' </summary>
     Shared Property IsPPAccessibleFromAutomation As Boolean
+
+    ''' <summary>
+    ''' Each second, the LED blinks while the active part program is accessible.
+    ''' </summary>
+    Private Sub dispatcherTimer_Tick(ByVal sender As Object, ByVal e As EventArgs)
+        If IsPPAccessibleFromAutomation Then
+            RaiseBlinkEvent()
+        End If
+    End Sub
 
     ''' <summary>
     ''' Registered once per type. Direct routing delivers only to handlers on this control, with
