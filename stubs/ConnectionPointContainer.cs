@@ -13,14 +13,13 @@ namespace PCDLRN.Stubs
     public sealed class ConnectionPointContainer : IConnectionPointContainer
     {
         private const int CONNECT_E_NOCONNECTION = unchecked((int)0x80040200);
-        private const int CONNECT_E_CANNOTCONNECT = unchecked((int)0x80040202);
         private readonly Dictionary<Guid, ConnectionPoint> points = new Dictionary<Guid, ConnectionPoint>();
 
         public ConnectionPointContainer()
         {
             foreach (Type source in new[] { typeof(IMachineEvents), typeof(IPartProgramEvents) })
             {
-                this.points.Add(source.GUID, new ConnectionPoint(source));
+                this.points.Add(source.GUID, new ConnectionPoint());
             }
         }
 
@@ -56,30 +55,17 @@ namespace PCDLRN.Stubs
         private sealed class ConnectionPoint : IConnectionPoint
         {
             internal readonly SortedDictionary<int, object> sinks = new SortedDictionary<int, object>();
-            private readonly Type source;
             private int lastCookie;
-
-            internal ConnectionPoint(Type source)
-            {
-                this.source = source;
-            }
 
             public void Advise(object pUnkSink, out int pdwCookie)
             {
-                if (!this.source.IsInstanceOfType(pUnkSink))
-                {
-                    throw new COMException("The sink does not implement " + this.source.Name, CONNECT_E_CANNOTCONNECT);
-                }
                 pdwCookie = ++this.lastCookie;
                 this.sinks.Add(pdwCookie, pUnkSink);
             }
 
             public void Unadvise(int dwCookie)
             {
-                if (!this.sinks.Remove(dwCookie))
-                {
-                    throw new COMException("No sink under cookie " + dwCookie, CONNECT_E_NOCONNECTION);
-                }
+                this.sinks.Remove(dwCookie);
             }
 
             public void GetConnectionInterface(out Guid pIID)
