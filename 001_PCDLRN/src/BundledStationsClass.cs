@@ -28,7 +28,7 @@ namespace PCDLRN
 		[MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
 		[DispId(0)]
 		[return: MarshalAs(UnmanagedType.Interface)]
-		public virtual extern Section _Item ([MarshalAs(UnmanagedType.Struct)] object StringOrNumber);
+		public virtual extern BundledStation _Item ([MarshalAs(UnmanagedType.Struct)] object StringOrNumber);
 	}
 
 	#endregion

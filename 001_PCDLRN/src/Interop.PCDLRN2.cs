@@ -18,6 +18,6 @@ namespace PCDLRN
         BundledStation Item([MarshalAs(UnmanagedType.Struct)] object StringOrNumber);
         [DispId(0), MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]
         [return: MarshalAs(UnmanagedType.Interface)]
-        Section _Item([MarshalAs(UnmanagedType.Struct)] object StringOrNumber);
+        BundledStation _Item([MarshalAs(UnmanagedType.Struct)] object StringOrNumber);
     }
 }
