@@ -24,9 +24,7 @@ namespace PCDLRN
             if (this.m_LearnHitDelegate != null)
             {
                 this.m_LearnHitDelegate(x, y, z, i, j, k);
-                return;
             }
-            return;
         }
         
         public void ExecuteHit(double x, double y, double z, double i, double j, double k)
@@ -34,19 +32,15 @@ namespace PCDLRN
             if (this.m_ExecuteHitDelegate != null)
             {
                 this.m_ExecuteHitDelegate(x, y, z, i, j, k);
-                return;
             }
-            return;
         }
         
-        public void ErrorMsg(string message, int code)
+        public void ErrorMsg(string message, int errorType)
         {
             if (this.m_ErrorMsgDelegate != null)
             {
-                this.m_ErrorMsgDelegate(message, code);
-                return;
+                this.m_ErrorMsgDelegate(message, errorType);
             }
-            return;
         }
         
         public void Command(int code)
@@ -54,9 +48,7 @@ namespace PCDLRN
             if (this.m_CommandDelegate != null)
             {
                 this.m_CommandDelegate(code);
-                return;
             }
-            return;
         }
 
         public void Readout(double x, double y, double z, double i, double j, double k)
@@ -64,9 +56,7 @@ namespace PCDLRN
             if (this.m_ReadoutDelegate != null)
             {
                 this.m_ReadoutDelegate(x, y, z, i, j, k);
-                return;
             }
-            return;
         }
 
         public void ExecuteManualScanHit(double x, double y, double z, double i, double j, double k)
@@ -74,9 +64,7 @@ namespace PCDLRN
             if (this.m_ExecuteManualScanHitDelegate != null)
             {
                 this.m_ExecuteManualScanHitDelegate(x, y, z, i, j, k);
-                return;
             }
-            return;
         }
 
         public void FeatureID(string id)
@@ -84,9 +72,7 @@ namespace PCDLRN
             if (this.m_FeatureIDDelegate != null)
             {
                 this.m_FeatureIDDelegate(id);
-                return;
             }
-            return;
         }
 
         public void FeatureType(string type)
@@ -94,9 +80,7 @@ namespace PCDLRN
             if (this.m_FeatureTypeDelegate != null)
             {
                 this.m_FeatureTypeDelegate(type);
-                return;
             }
-            return;
         }
 
         public void RMS(double rms)
@@ -104,39 +88,31 @@ namespace PCDLRN
             if (this.m_RMSDelegate != null)
             {
                 this.m_RMSDelegate(rms);
-                return;
             }
-            return;
         }
 
-        public void DistanceToTarget(double first, double second, double third, double fourth, double fifth)
+        public void DistanceToTarget(double dX, double dY, double dZ, double t, double tol)
         {
             if (this.m_DistanceToTargetDelegate != null)
             {
-                this.m_DistanceToTargetDelegate(first, second, third, fourth, fifth);
-                return;
+                this.m_DistanceToTargetDelegate(dX, dY, dZ, t, tol);
             }
-            return;
         }
 
-        public void DistanceToClosestCAD(double first, double second, double third, double fourth, double fifth)
+        public void DistanceToClosestCAD(double dX, double dY, double dZ, double t, double tol)
         {
             if (this.m_DistanceToClosestCADDelegate != null)
             {
-                this.m_DistanceToClosestCADDelegate(first, second, third, fourth, fifth);
-                return;
+                this.m_DistanceToClosestCADDelegate(dX, dY, dZ, t, tol);
             }
-            return;
         }
 
-        public void ReadoutExt(double first, double second, double third)
+        public void ReadoutExt(double x, double y, double z)
         {
             if (this.m_ReadoutExtDelegate != null)
             {
-                this.m_ReadoutExtDelegate(first, second, third);
-                return;
+                this.m_ReadoutExtDelegate(x, y, z);
             }
-            return;
         }
 
         internal IMachineEvents_SinkHelper()
@@ -165,17 +141,14 @@ namespace PCDLRN
 
         private void Init()
         {
-            System.Runtime.InteropServices.ComTypes.IConnectionPoint point;
-            System.Guid gUID = new System.Guid(new byte[] { 5, 0x54, 0x55, 0x72, 3, 0xec, 0xd1, 0x11, 0x94, 0xc4, 0, 0x60, 8, 0x40, 0x43, 0xb5 });
-            this.m_ConnectionPointContainer.FindConnectionPoint(ref gUID, out point);
-            this.m_ConnectionPoint = (System.Runtime.InteropServices.ComTypes.IConnectionPoint) point;
+            System.Guid guid = typeof(IMachineEvents).GUID;
+            this.m_ConnectionPointContainer.FindConnectionPoint(ref guid, out this.m_ConnectionPoint);
             this.m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
         
         public void add_LearnHit(IMachineEvents_LearnHitEventHandler handler)
         {
             IMachineEvents_SinkHelper NewSink;
-            int cookie;
             bool lockTaken = false;
             try
             {
@@ -185,9 +158,7 @@ namespace PCDLRN
                     this.Init();
                 }
                 NewSink = new IMachineEvents_SinkHelper();
-                cookie = 0;
-                this.m_ConnectionPoint.Advise(NewSink, out cookie);
-                NewSink.m_dwCookie = cookie;
+                this.m_ConnectionPoint.Advise(NewSink, out NewSink.m_dwCookie);
                 NewSink.m_LearnHitDelegate = handler;
                 this.m_aEventSinkHelpers.Add(NewSink);
             }
@@ -198,7 +169,6 @@ namespace PCDLRN
                     System.Threading.Monitor.Exit(this);
                 }
             }
-            return;
         }
         
         public void remove_LearnHit(IMachineEvents_LearnHitEventHandler handler)
@@ -215,7 +185,7 @@ namespace PCDLRN
                         IMachineEvents_SinkHelper sink = (IMachineEvents_SinkHelper) this.m_aEventSinkHelpers[i];
                         if (sink.m_LearnHitDelegate != null)
                         {
-                            if (((System.Delegate) sink.m_LearnHitDelegate).Equals(handler))
+                            if (sink.m_LearnHitDelegate.Equals(handler))
                             {
                                 this.m_aEventSinkHelpers.RemoveAt(i);
                                 this.m_ConnectionPoint.Unadvise(sink.m_dwCookie);
@@ -238,13 +208,11 @@ namespace PCDLRN
                     System.Threading.Monitor.Exit(this);
                 }
             }
-            return;
         }
         
         public void add_ExecuteHit(IMachineEvents_ExecuteHitEventHandler handler)
         {
             IMachineEvents_SinkHelper NewSink;
-            int cookie;
             bool lockTaken = false;
             try
             {
@@ -254,9 +222,7 @@ namespace PCDLRN
                     this.Init();
                 }
                 NewSink = new IMachineEvents_SinkHelper();
-                cookie = 0;
-                this.m_ConnectionPoint.Advise(NewSink, out cookie);
-                NewSink.m_dwCookie = cookie;
+                this.m_ConnectionPoint.Advise(NewSink, out NewSink.m_dwCookie);
                 NewSink.m_ExecuteHitDelegate = handler;
                 this.m_aEventSinkHelpers.Add(NewSink);
             }
@@ -267,7 +233,6 @@ namespace PCDLRN
                     System.Threading.Monitor.Exit(this);
                 }
             }
-            return;
         }
         
         public void remove_ExecuteHit(IMachineEvents_ExecuteHitEventHandler handler)
@@ -284,7 +249,7 @@ namespace PCDLRN
                         IMachineEvents_SinkHelper sink = (IMachineEvents_SinkHelper) this.m_aEventSinkHelpers[i];
                         if (sink.m_ExecuteHitDelegate != null)
                         {
-                            if (((System.Delegate) sink.m_ExecuteHitDelegate).Equals(handler))
+                            if (sink.m_ExecuteHitDelegate.Equals(handler))
                             {
                                 this.m_aEventSinkHelpers.RemoveAt(i);
                                 this.m_ConnectionPoint.Unadvise(sink.m_dwCookie);
@@ -307,13 +272,11 @@ namespace PCDLRN
                     System.Threading.Monitor.Exit(this);
                 }
             }
-            return;
         }               
         
         public void add_ErrorMsg(IMachineEvents_ErrorMsgEventHandler handler)
         {
             IMachineEvents_SinkHelper NewSink;
-            int cookie;
             bool lockTaken = false;
             try
             {
@@ -323,9 +286,7 @@ namespace PCDLRN
                     this.Init();
                 }
                 NewSink = new IMachineEvents_SinkHelper();
-                cookie = 0;
-                this.m_ConnectionPoint.Advise(NewSink, out cookie);
-                NewSink.m_dwCookie = cookie;
+                this.m_ConnectionPoint.Advise(NewSink, out NewSink.m_dwCookie);
                 NewSink.m_ErrorMsgDelegate = handler;
                 this.m_aEventSinkHelpers.Add(NewSink);
             }
@@ -336,7 +297,6 @@ namespace PCDLRN
                     System.Threading.Monitor.Exit(this);
                 }
             }
-            return;
         }
         
         public void remove_ErrorMsg(IMachineEvents_ErrorMsgEventHandler handler)
@@ -353,7 +313,7 @@ namespace PCDLRN
                         IMachineEvents_SinkHelper sink = (IMachineEvents_SinkHelper) this.m_aEventSinkHelpers[i];
                         if (sink.m_ErrorMsgDelegate != null)
                         {
-                            if (((System.Delegate) sink.m_ErrorMsgDelegate).Equals(handler))
+                            if (sink.m_ErrorMsgDelegate.Equals(handler))
                             {
                                 this.m_aEventSinkHelpers.RemoveAt(i);
                                 this.m_ConnectionPoint.Unadvise(sink.m_dwCookie);
@@ -376,13 +336,11 @@ namespace PCDLRN
                     System.Threading.Monitor.Exit(this);
                 }
             }
-            return;
         }
         
         public void add_Command(IMachineEvents_CommandEventHandler handler)
         {
             IMachineEvents_SinkHelper NewSink;
-            int cookie;
             bool lockTaken = false;
             try
             {
@@ -392,9 +350,7 @@ namespace PCDLRN
                     this.Init();
                 }
                 NewSink = new IMachineEvents_SinkHelper();
-                cookie = 0;
-                this.m_ConnectionPoint.Advise(NewSink, out cookie);
-                NewSink.m_dwCookie = cookie;
+                this.m_ConnectionPoint.Advise(NewSink, out NewSink.m_dwCookie);
                 NewSink.m_CommandDelegate = handler;
                 this.m_aEventSinkHelpers.Add(NewSink);
             }
@@ -405,7 +361,6 @@ namespace PCDLRN
                     System.Threading.Monitor.Exit(this);
                 }
             }
-            return;
         }
         
         public void remove_Command(IMachineEvents_CommandEventHandler handler)
@@ -422,7 +377,7 @@ namespace PCDLRN
                         IMachineEvents_SinkHelper sink = (IMachineEvents_SinkHelper) this.m_aEventSinkHelpers[i];
                         if (sink.m_CommandDelegate != null)
                         {
-                            if (((System.Delegate) sink.m_CommandDelegate).Equals(handler))
+                            if (sink.m_CommandDelegate.Equals(handler))
                             {
                                 this.m_aEventSinkHelpers.RemoveAt(i);
                                 this.m_ConnectionPoint.Unadvise(sink.m_dwCookie);
@@ -445,13 +400,11 @@ namespace PCDLRN
                     System.Threading.Monitor.Exit(this);
                 }
             }
-            return;
         }
         
         public void add_Readout(IMachineEvents_ReadoutEventHandler handler)
         {
             IMachineEvents_SinkHelper NewSink;
-            int cookie;
             bool lockTaken = false;
             try
             {
@@ -461,9 +414,7 @@ namespace PCDLRN
                     this.Init();
                 }
                 NewSink = new IMachineEvents_SinkHelper();
-                cookie = 0;
-                this.m_ConnectionPoint.Advise(NewSink, out cookie);
-                NewSink.m_dwCookie = cookie;
+                this.m_ConnectionPoint.Advise(NewSink, out NewSink.m_dwCookie);
                 NewSink.m_ReadoutDelegate = handler;
                 this.m_aEventSinkHelpers.Add(NewSink);
             }
@@ -474,7 +425,6 @@ namespace PCDLRN
                     System.Threading.Monitor.Exit(this);
                 }
             }
-            return;
         }
         
         public void remove_Readout(IMachineEvents_ReadoutEventHandler handler)
@@ -491,7 +441,7 @@ namespace PCDLRN
                         IMachineEvents_SinkHelper sink = (IMachineEvents_SinkHelper) this.m_aEventSinkHelpers[i];
                         if (sink.m_ReadoutDelegate != null)
                         {
-                            if (((System.Delegate) sink.m_ReadoutDelegate).Equals(handler))
+                            if (sink.m_ReadoutDelegate.Equals(handler))
                             {
                                 this.m_aEventSinkHelpers.RemoveAt(i);
                                 this.m_ConnectionPoint.Unadvise(sink.m_dwCookie);
@@ -514,13 +464,11 @@ namespace PCDLRN
                     System.Threading.Monitor.Exit(this);
                 }
             }
-            return;
         }
         
         public void add_ExecuteManualScanHit(IMachineEvents_ExecuteManualScanHitEventHandler handler)
         {
             IMachineEvents_SinkHelper NewSink;
-            int cookie;
             bool lockTaken = false;
             try
             {
@@ -530,9 +478,7 @@ namespace PCDLRN
                     this.Init();
                 }
                 NewSink = new IMachineEvents_SinkHelper();
-                cookie = 0;
-                this.m_ConnectionPoint.Advise(NewSink, out cookie);
-                NewSink.m_dwCookie = cookie;
+                this.m_ConnectionPoint.Advise(NewSink, out NewSink.m_dwCookie);
                 NewSink.m_ExecuteManualScanHitDelegate = handler;
                 this.m_aEventSinkHelpers.Add(NewSink);
             }
@@ -543,7 +489,6 @@ namespace PCDLRN
                     System.Threading.Monitor.Exit(this);
                 }
             }
-            return;
         }
         
         public void remove_ExecuteManualScanHit(IMachineEvents_ExecuteManualScanHitEventHandler handler)
@@ -560,7 +505,7 @@ namespace PCDLRN
                         IMachineEvents_SinkHelper sink = (IMachineEvents_SinkHelper) this.m_aEventSinkHelpers[i];
                         if (sink.m_ExecuteManualScanHitDelegate != null)
                         {
-                            if (((System.Delegate) sink.m_ExecuteManualScanHitDelegate).Equals(handler))
+                            if (sink.m_ExecuteManualScanHitDelegate.Equals(handler))
                             {
                                 this.m_aEventSinkHelpers.RemoveAt(i);
                                 this.m_ConnectionPoint.Unadvise(sink.m_dwCookie);
@@ -583,13 +528,11 @@ namespace PCDLRN
                     System.Threading.Monitor.Exit(this);
                 }
             }
-            return;
         }
         
         public void add_FeatureID(IMachineEvents_FeatureIDEventHandler handler)
         {
             IMachineEvents_SinkHelper NewSink;
-            int cookie;
             bool lockTaken = false;
             try
             {
@@ -599,9 +542,7 @@ namespace PCDLRN
                     this.Init();
                 }
                 NewSink = new IMachineEvents_SinkHelper();
-                cookie = 0;
-                this.m_ConnectionPoint.Advise(NewSink, out cookie);
-                NewSink.m_dwCookie = cookie;
+                this.m_ConnectionPoint.Advise(NewSink, out NewSink.m_dwCookie);
                 NewSink.m_FeatureIDDelegate = handler;
                 this.m_aEventSinkHelpers.Add(NewSink);
             }
@@ -612,7 +553,6 @@ namespace PCDLRN
                     System.Threading.Monitor.Exit(this);
                 }
             }
-            return;
         }
         
         public void remove_FeatureID(IMachineEvents_FeatureIDEventHandler handler)
@@ -629,7 +569,7 @@ namespace PCDLRN
                         IMachineEvents_SinkHelper sink = (IMachineEvents_SinkHelper) this.m_aEventSinkHelpers[i];
                         if (sink.m_FeatureIDDelegate != null)
                         {
-                            if (((System.Delegate) sink.m_FeatureIDDelegate).Equals(handler))
+                            if (sink.m_FeatureIDDelegate.Equals(handler))
                             {
                                 this.m_aEventSinkHelpers.RemoveAt(i);
                                 this.m_ConnectionPoint.Unadvise(sink.m_dwCookie);
@@ -652,13 +592,11 @@ namespace PCDLRN
                     System.Threading.Monitor.Exit(this);
                 }
             }
-            return;
         }
         
         public void add_FeatureType(IMachineEvents_FeatureTypeEventHandler handler)
         {
             IMachineEvents_SinkHelper NewSink;
-            int cookie;
             bool lockTaken = false;
             try
             {
@@ -668,9 +606,7 @@ namespace PCDLRN
                     this.Init();
                 }
                 NewSink = new IMachineEvents_SinkHelper();
-                cookie = 0;
-                this.m_ConnectionPoint.Advise(NewSink, out cookie);
-                NewSink.m_dwCookie = cookie;
+                this.m_ConnectionPoint.Advise(NewSink, out NewSink.m_dwCookie);
                 NewSink.m_FeatureTypeDelegate = handler;
                 this.m_aEventSinkHelpers.Add(NewSink);
             }
@@ -681,7 +617,6 @@ namespace PCDLRN
                     System.Threading.Monitor.Exit(this);
                 }
             }
-            return;
         }
         
         public void remove_FeatureType(IMachineEvents_FeatureTypeEventHandler handler)
@@ -698,7 +633,7 @@ namespace PCDLRN
                         IMachineEvents_SinkHelper sink = (IMachineEvents_SinkHelper) this.m_aEventSinkHelpers[i];
                         if (sink.m_FeatureTypeDelegate != null)
                         {
-                            if (((System.Delegate) sink.m_FeatureTypeDelegate).Equals(handler))
+                            if (sink.m_FeatureTypeDelegate.Equals(handler))
                             {
                                 this.m_aEventSinkHelpers.RemoveAt(i);
                                 this.m_ConnectionPoint.Unadvise(sink.m_dwCookie);
@@ -721,13 +656,11 @@ namespace PCDLRN
                     System.Threading.Monitor.Exit(this);
                 }
             }
-            return;
         }
         
         public void add_RMS(IMachineEvents_RMSEventHandler handler)
         {
             IMachineEvents_SinkHelper NewSink;
-            int cookie;
             bool lockTaken = false;
             try
             {
@@ -737,9 +670,7 @@ namespace PCDLRN
                     this.Init();
                 }
                 NewSink = new IMachineEvents_SinkHelper();
-                cookie = 0;
-                this.m_ConnectionPoint.Advise(NewSink, out cookie);
-                NewSink.m_dwCookie = cookie;
+                this.m_ConnectionPoint.Advise(NewSink, out NewSink.m_dwCookie);
                 NewSink.m_RMSDelegate = handler;
                 this.m_aEventSinkHelpers.Add(NewSink);
             }
@@ -750,7 +681,6 @@ namespace PCDLRN
                     System.Threading.Monitor.Exit(this);
                 }
             }
-            return;
         }
         
         public void remove_RMS(IMachineEvents_RMSEventHandler handler)
@@ -767,7 +697,7 @@ namespace PCDLRN
                         IMachineEvents_SinkHelper sink = (IMachineEvents_SinkHelper) this.m_aEventSinkHelpers[i];
                         if (sink.m_RMSDelegate != null)
                         {
-                            if (((System.Delegate) sink.m_RMSDelegate).Equals(handler))
+                            if (sink.m_RMSDelegate.Equals(handler))
                             {
                                 this.m_aEventSinkHelpers.RemoveAt(i);
                                 this.m_ConnectionPoint.Unadvise(sink.m_dwCookie);
@@ -790,13 +720,11 @@ namespace PCDLRN
                     System.Threading.Monitor.Exit(this);
                 }
             }
-            return;
         }
         
         public void add_DistanceToTarget(IMachineEvents_DistanceToTargetEventHandler handler)
         {
             IMachineEvents_SinkHelper NewSink;
-            int cookie;
             bool lockTaken = false;
             try
             {
@@ -806,9 +734,7 @@ namespace PCDLRN
                     this.Init();
                 }
                 NewSink = new IMachineEvents_SinkHelper();
-                cookie = 0;
-                this.m_ConnectionPoint.Advise(NewSink, out cookie);
-                NewSink.m_dwCookie = cookie;
+                this.m_ConnectionPoint.Advise(NewSink, out NewSink.m_dwCookie);
                 NewSink.m_DistanceToTargetDelegate = handler;
                 this.m_aEventSinkHelpers.Add(NewSink);
             }
@@ -819,7 +745,6 @@ namespace PCDLRN
                     System.Threading.Monitor.Exit(this);
                 }
             }
-            return;
         }
         
         public void remove_DistanceToTarget(IMachineEvents_DistanceToTargetEventHandler handler)
@@ -836,7 +761,7 @@ namespace PCDLRN
                         IMachineEvents_SinkHelper sink = (IMachineEvents_SinkHelper) this.m_aEventSinkHelpers[i];
                         if (sink.m_DistanceToTargetDelegate != null)
                         {
-                            if (((System.Delegate) sink.m_DistanceToTargetDelegate).Equals(handler))
+                            if (sink.m_DistanceToTargetDelegate.Equals(handler))
                             {
                                 this.m_aEventSinkHelpers.RemoveAt(i);
                                 this.m_ConnectionPoint.Unadvise(sink.m_dwCookie);
@@ -859,13 +784,11 @@ namespace PCDLRN
                     System.Threading.Monitor.Exit(this);
                 }
             }
-            return;
         }
         
         public void add_DistanceToClosestCAD(IMachineEvents_DistanceToClosestCADEventHandler handler)
         {
             IMachineEvents_SinkHelper NewSink;
-            int cookie;
             bool lockTaken = false;
             try
             {
@@ -875,9 +798,7 @@ namespace PCDLRN
                     this.Init();
                 }
                 NewSink = new IMachineEvents_SinkHelper();
-                cookie = 0;
-                this.m_ConnectionPoint.Advise(NewSink, out cookie);
-                NewSink.m_dwCookie = cookie;
+                this.m_ConnectionPoint.Advise(NewSink, out NewSink.m_dwCookie);
                 NewSink.m_DistanceToClosestCADDelegate = handler;
                 this.m_aEventSinkHelpers.Add(NewSink);
             }
@@ -888,7 +809,6 @@ namespace PCDLRN
                     System.Threading.Monitor.Exit(this);
                 }
             }
-            return;
         }
         
         public void remove_DistanceToClosestCAD(IMachineEvents_DistanceToClosestCADEventHandler handler)
@@ -905,7 +825,7 @@ namespace PCDLRN
                         IMachineEvents_SinkHelper sink = (IMachineEvents_SinkHelper) this.m_aEventSinkHelpers[i];
                         if (sink.m_DistanceToClosestCADDelegate != null)
                         {
-                            if (((System.Delegate) sink.m_DistanceToClosestCADDelegate).Equals(handler))
+                            if (sink.m_DistanceToClosestCADDelegate.Equals(handler))
                             {
                                 this.m_aEventSinkHelpers.RemoveAt(i);
                                 this.m_ConnectionPoint.Unadvise(sink.m_dwCookie);
@@ -928,13 +848,11 @@ namespace PCDLRN
                     System.Threading.Monitor.Exit(this);
                 }
             }
-            return;
         }
         
         public void add_ReadoutExt(IMachineEvents_ReadoutExtEventHandler handler)
         {
             IMachineEvents_SinkHelper NewSink;
-            int cookie;
             bool lockTaken = false;
             try
             {
@@ -944,9 +862,7 @@ namespace PCDLRN
                     this.Init();
                 }
                 NewSink = new IMachineEvents_SinkHelper();
-                cookie = 0;
-                this.m_ConnectionPoint.Advise(NewSink, out cookie);
-                NewSink.m_dwCookie = cookie;
+                this.m_ConnectionPoint.Advise(NewSink, out NewSink.m_dwCookie);
                 NewSink.m_ReadoutExtDelegate = handler;
                 this.m_aEventSinkHelpers.Add(NewSink);
             }
@@ -957,7 +873,6 @@ namespace PCDLRN
                     System.Threading.Monitor.Exit(this);
                 }
             }
-            return;
         }
         
         public void remove_ReadoutExt(IMachineEvents_ReadoutExtEventHandler handler)
@@ -974,7 +889,7 @@ namespace PCDLRN
                         IMachineEvents_SinkHelper sink = (IMachineEvents_SinkHelper) this.m_aEventSinkHelpers[i];
                         if (sink.m_ReadoutExtDelegate != null)
                         {
-                            if (((System.Delegate) sink.m_ReadoutExtDelegate).Equals(handler))
+                            if (sink.m_ReadoutExtDelegate.Equals(handler))
                             {
                                 this.m_aEventSinkHelpers.RemoveAt(i);
                                 this.m_ConnectionPoint.Unadvise(sink.m_dwCookie);
@@ -997,20 +912,17 @@ namespace PCDLRN
                     System.Threading.Monitor.Exit(this);
                 }
             }
-            return;
         }
         
         public IMachineEvents_EventProvider(object container)
         {
             this.m_ConnectionPointContainer = (System.Runtime.InteropServices.ComTypes.IConnectionPointContainer) container;            
-            return;
         }
         
         public void Dispose()
         {
             this.Finalize();
             System.GC.SuppressFinalize(this);
-            return;
         }
     }
 }

@@ -4,7 +4,7 @@ using System.Collections;
 
 namespace PCDLRN
 {
-    #region Event Sink Helper for IPartProgramEvents Interface
+    #region Event Provider for IPartProgramEvents Interface
 
     internal sealed partial class IPartProgramEvents_EventProvider : IPartProgramEvents_Event, IDisposable
     {
@@ -16,53 +16,48 @@ namespace PCDLRN
 
         private void Init()
         {
-            System.Runtime.InteropServices.ComTypes.IConnectionPoint pConnectionPoint = null;
-            Guid tmp = new Guid(0x4725089du, 0xc54a, 0x11d3, 0x91, 181, 0, 192, 79, 121, 99, 0x27);
-            this.m_ConnectionPointContainer.FindConnectionPoint(ref tmp, out pConnectionPoint);
-            this.m_ConnectionPoint = (System.Runtime.InteropServices.ComTypes.IConnectionPoint)pConnectionPoint;
+            Guid guid = typeof(IPartProgramEvents).GUID;
+            this.m_ConnectionPointContainer.FindConnectionPoint(ref guid, out this.m_ConnectionPoint);
             this.m_aEventSinkHelpers = new ArrayList();
         }
 
-        public void add_OnObjectAboutToExecute(IPartProgramEvents_OnObjectAboutToExecuteEventHandler Delegate)
+        public void add_OnObjectAboutToExecute(IPartProgramEvents_OnObjectAboutToExecuteEventHandler handler)
         {
             lock (this)
             {
                 IPartProgramEvents_SinkHelper helper;
-                int num;
                 if (this.m_ConnectionPoint == null)
                 {
                     this.Init();
                 }
                 helper = new IPartProgramEvents_SinkHelper();
-                num = 0;
-                this.m_ConnectionPoint.Advise(helper, out num);
-                helper.m_dwCookie = num;
-                helper.m_OnObjectAboutToExecuteDelegate = (IPartProgramEvents_OnObjectAboutToExecuteEventHandler)Delegate;
+                this.m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
+                helper.m_OnObjectAboutToExecuteDelegate = handler;
                 this.m_aEventSinkHelpers.Add(helper);
             }
         }
 
-        public void remove_OnObjectAboutToExecute(IPartProgramEvents_OnObjectAboutToExecuteEventHandler Delegate)
+        public void remove_OnObjectAboutToExecute(IPartProgramEvents_OnObjectAboutToExecuteEventHandler handler)
         {
             lock (this)
             {
-                int num;
-                int num2;
+                int count;
+                int i;
                 IPartProgramEvents_SinkHelper helper;
                 if (this.m_aEventSinkHelpers != null)
                 {
-                    num = this.m_aEventSinkHelpers.Count;
-                    num2 = 0;
-                    if (0 < num)
+                    count = this.m_aEventSinkHelpers.Count;
+                    i = 0;
+                    if (0 < count)
                     {
                         do
                         {
-                            helper = (IPartProgramEvents_SinkHelper)this.m_aEventSinkHelpers[num2];
-                            if (((helper.m_OnObjectAboutToExecuteDelegate != null) && (helper.m_OnObjectAboutToExecuteDelegate.Equals(Delegate) == true)))
+                            helper = (IPartProgramEvents_SinkHelper)this.m_aEventSinkHelpers[i];
+                            if (helper.m_OnObjectAboutToExecuteDelegate != null && helper.m_OnObjectAboutToExecuteDelegate.Equals(handler))
                             {
-                                this.m_aEventSinkHelpers.RemoveAt(num2);
+                                this.m_aEventSinkHelpers.RemoveAt(i);
                                 this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
-                                if (num > 1)
+                                if (count > 1)
                                 {
                                     return;
                                 }
@@ -71,54 +66,51 @@ namespace PCDLRN
                                 this.m_aEventSinkHelpers = null;
                                 return;
                             }
-                            num2++;
+                            i++;
                         }
-                        while (num2 < num);
+                        while (i < count);
                     }
                 }
             }
         }
 
-        public void add_OnObjectExecuted(IPartProgramEvents_OnObjectExecutedEventHandler Delegate)
+        public void add_OnObjectExecuted(IPartProgramEvents_OnObjectExecutedEventHandler handler)
         {
             lock (this)
             {
                 IPartProgramEvents_SinkHelper helper;
-                int num;
                 if (this.m_ConnectionPoint == null)
                 {
                     this.Init();
                 }
                 helper = new IPartProgramEvents_SinkHelper();
-                num = 0;
-                this.m_ConnectionPoint.Advise(helper, out num);
-                helper.m_dwCookie = num;
-                helper.m_OnObjectExecutedDelegate = (IPartProgramEvents_OnObjectExecutedEventHandler)Delegate;
+                this.m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
+                helper.m_OnObjectExecutedDelegate = handler;
                 this.m_aEventSinkHelpers.Add(helper);
             }
         }
 
-        public void remove_OnObjectExecuted(IPartProgramEvents_OnObjectExecutedEventHandler Delegate)
+        public void remove_OnObjectExecuted(IPartProgramEvents_OnObjectExecutedEventHandler handler)
         {
             lock (this)
             {
-                int num;
-                int num2;
+                int count;
+                int i;
                 IPartProgramEvents_SinkHelper helper;
                 if (this.m_aEventSinkHelpers != null)
                 {
-                    num = this.m_aEventSinkHelpers.Count;
-                    num2 = 0;
-                    if (0 < num)
+                    count = this.m_aEventSinkHelpers.Count;
+                    i = 0;
+                    if (0 < count)
                     {
                         do
                         {
-                            helper = (IPartProgramEvents_SinkHelper)this.m_aEventSinkHelpers[num2];
-                            if (((helper.m_OnObjectExecutedDelegate != null) && (helper.m_OnObjectExecutedDelegate.Equals(Delegate) == true)))
+                            helper = (IPartProgramEvents_SinkHelper)this.m_aEventSinkHelpers[i];
+                            if (helper.m_OnObjectExecutedDelegate != null && helper.m_OnObjectExecutedDelegate.Equals(handler))
                             {
-                                this.m_aEventSinkHelpers.RemoveAt(num2);
+                                this.m_aEventSinkHelpers.RemoveAt(i);
                                 this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
-                                if (num > 1)
+                                if (count > 1)
                                 {
                                     return;
                                 }
@@ -127,54 +119,51 @@ namespace PCDLRN
                                 this.m_aEventSinkHelpers = null;
                                 return;
                             }
-                            num2++;
+                            i++;
                         }
-                        while (num2 < num);
+                        while (i < count);
                     }
                 }
             }
         }
 
-        public void add_OnStartExecution(IPartProgramEvents_OnStartExecutionEventHandler Delegate)
+        public void add_OnStartExecution(IPartProgramEvents_OnStartExecutionEventHandler handler)
         {
             lock (this)
             {
                 IPartProgramEvents_SinkHelper helper;
-                int num;
                 if (this.m_ConnectionPoint == null)
                 {
                     this.Init();
                 }
                 helper = new IPartProgramEvents_SinkHelper();
-                num = 0;
-                this.m_ConnectionPoint.Advise(helper, out num);
-                helper.m_dwCookie = num;
-                helper.m_OnStartExecutionDelegate = (IPartProgramEvents_OnStartExecutionEventHandler)Delegate;
+                this.m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
+                helper.m_OnStartExecutionDelegate = handler;
                 this.m_aEventSinkHelpers.Add(helper);
             }
         }
 
-        public void remove_OnStartExecution(IPartProgramEvents_OnStartExecutionEventHandler Delegate)
+        public void remove_OnStartExecution(IPartProgramEvents_OnStartExecutionEventHandler handler)
         {
             lock (this)
             {
-                int num;
-                int num2;
+                int count;
+                int i;
                 IPartProgramEvents_SinkHelper helper;
                 if (this.m_aEventSinkHelpers != null)
                 {
-                    num = this.m_aEventSinkHelpers.Count;
-                    num2 = 0;
-                    if (0 < num)
+                    count = this.m_aEventSinkHelpers.Count;
+                    i = 0;
+                    if (0 < count)
                     {
                         do
                         {
-                            helper = (IPartProgramEvents_SinkHelper)this.m_aEventSinkHelpers[num2];
-                            if (((helper.m_OnStartExecutionDelegate != null) && (helper.m_OnStartExecutionDelegate.Equals(Delegate) == true)))
+                            helper = (IPartProgramEvents_SinkHelper)this.m_aEventSinkHelpers[i];
+                            if (helper.m_OnStartExecutionDelegate != null && helper.m_OnStartExecutionDelegate.Equals(handler))
                             {
-                                this.m_aEventSinkHelpers.RemoveAt(num2);
+                                this.m_aEventSinkHelpers.RemoveAt(i);
                                 this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
-                                if (num > 1)
+                                if (count > 1)
                                 {
                                     return;
                                 }
@@ -183,54 +172,51 @@ namespace PCDLRN
                                 this.m_aEventSinkHelpers = null;
                                 return;
                             }
-                            num2++;
+                            i++;
                         }
-                        while (num2 < num);
+                        while (i < count);
                     }
                 }
             }
         }
 
-        public void add_OnEndExecution(IPartProgramEvents_OnEndExecutionEventHandler Delegate)
+        public void add_OnEndExecution(IPartProgramEvents_OnEndExecutionEventHandler handler)
         {
             lock (this)
             {
                 IPartProgramEvents_SinkHelper helper;
-                int num;
                 if (this.m_ConnectionPoint == null)
                 {
                     this.Init();
                 }
                 helper = new IPartProgramEvents_SinkHelper();
-                num = 0;
-                this.m_ConnectionPoint.Advise(helper, out num);
-                helper.m_dwCookie = num;
-                helper.m_OnEndExecutionDelegate = (IPartProgramEvents_OnEndExecutionEventHandler)Delegate;
+                this.m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
+                helper.m_OnEndExecutionDelegate = handler;
                 this.m_aEventSinkHelpers.Add(helper);
             }
         }
 
-        public void remove_OnEndExecution(IPartProgramEvents_OnEndExecutionEventHandler Delegate)
+        public void remove_OnEndExecution(IPartProgramEvents_OnEndExecutionEventHandler handler)
         {
             lock (this)
             {
-                int num;
-                int num2;
+                int count;
+                int i;
                 IPartProgramEvents_SinkHelper helper;
                 if (this.m_aEventSinkHelpers != null)
                 {
-                    num = this.m_aEventSinkHelpers.Count;
-                    num2 = 0;
-                    if (0 < num)
+                    count = this.m_aEventSinkHelpers.Count;
+                    i = 0;
+                    if (0 < count)
                     {
                         do
                         {
-                            helper = (IPartProgramEvents_SinkHelper)this.m_aEventSinkHelpers[num2];
-                            if (((helper.m_OnEndExecutionDelegate != null) && (helper.m_OnEndExecutionDelegate.Equals(Delegate) == true)))
+                            helper = (IPartProgramEvents_SinkHelper)this.m_aEventSinkHelpers[i];
+                            if (helper.m_OnEndExecutionDelegate != null && helper.m_OnEndExecutionDelegate.Equals(handler))
                             {
-                                this.m_aEventSinkHelpers.RemoveAt(num2);
+                                this.m_aEventSinkHelpers.RemoveAt(i);
                                 this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
-                                if (num > 1)
+                                if (count > 1)
                                 {
                                     return;
                                 }
@@ -239,54 +225,51 @@ namespace PCDLRN
                                 this.m_aEventSinkHelpers = null;
                                 return;
                             }
-                            num2++;
+                            i++;
                         }
-                        while (num2 < num);
+                        while (i < count);
                     }
                 }
             }
         }
 
-        public void add_OnAddObject(IPartProgramEvents_OnAddObjectEventHandler Delegate)
+        public void add_OnAddObject(IPartProgramEvents_OnAddObjectEventHandler handler)
         {
             lock (this)
             {
                 IPartProgramEvents_SinkHelper helper;
-                int num;
                 if (this.m_ConnectionPoint == null)
                 {
                     this.Init();
                 }
                 helper = new IPartProgramEvents_SinkHelper();
-                num = 0;
-                this.m_ConnectionPoint.Advise(helper, out num);
-                helper.m_dwCookie = num;
-                helper.m_OnAddObjectDelegate = (IPartProgramEvents_OnAddObjectEventHandler)Delegate;
+                this.m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
+                helper.m_OnAddObjectDelegate = handler;
                 this.m_aEventSinkHelpers.Add(helper);
             }
         }
 
-        public void remove_OnAddObject(IPartProgramEvents_OnAddObjectEventHandler Delegate)
+        public void remove_OnAddObject(IPartProgramEvents_OnAddObjectEventHandler handler)
         {
             lock (this)
             {
-                int num;
-                int num2;
+                int count;
+                int i;
                 IPartProgramEvents_SinkHelper helper;
                 if (this.m_aEventSinkHelpers != null)
                 {
-                    num = this.m_aEventSinkHelpers.Count;
-                    num2 = 0;
-                    if (0 < num)
+                    count = this.m_aEventSinkHelpers.Count;
+                    i = 0;
+                    if (0 < count)
                     {
                         do
                         {
-                            helper = (IPartProgramEvents_SinkHelper)this.m_aEventSinkHelpers[num2];
-                            if (((helper.m_OnAddObjectDelegate != null) && (helper.m_OnAddObjectDelegate.Equals(Delegate) == true)))
+                            helper = (IPartProgramEvents_SinkHelper)this.m_aEventSinkHelpers[i];
+                            if (helper.m_OnAddObjectDelegate != null && helper.m_OnAddObjectDelegate.Equals(handler))
                             {
-                                this.m_aEventSinkHelpers.RemoveAt(num2);
+                                this.m_aEventSinkHelpers.RemoveAt(i);
                                 this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
-                                if (num > 1)
+                                if (count > 1)
                                 {
                                     return;
                                 }
@@ -295,54 +278,51 @@ namespace PCDLRN
                                 this.m_aEventSinkHelpers = null;
                                 return;
                             }
-                            num2++;
+                            i++;
                         }
-                        while (num2 < num);
+                        while (i < count);
                     }
                 }
             }
         }
 
-        public void add_OnExecuteDialogErrorMsg(IPartProgramEvents_OnExecuteDialogErrorMsgEventHandler Delegate)
+        public void add_OnExecuteDialogErrorMsg(IPartProgramEvents_OnExecuteDialogErrorMsgEventHandler handler)
         {
             lock (this)
             {
                 IPartProgramEvents_SinkHelper helper;
-                int num;
                 if (this.m_ConnectionPoint == null)
                 {
                     this.Init();
                 }
                 helper = new IPartProgramEvents_SinkHelper();
-                num = 0;
-                this.m_ConnectionPoint.Advise(helper, out num);
-                helper.m_dwCookie = num;
-                helper.m_OnExecuteDialogErrorMsgDelegate = (IPartProgramEvents_OnExecuteDialogErrorMsgEventHandler)Delegate;
+                this.m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
+                helper.m_OnExecuteDialogErrorMsgDelegate = handler;
                 this.m_aEventSinkHelpers.Add(helper);
             }
         }
 
-        public void remove_OnExecuteDialogErrorMsg(IPartProgramEvents_OnExecuteDialogErrorMsgEventHandler Delegate)
+        public void remove_OnExecuteDialogErrorMsg(IPartProgramEvents_OnExecuteDialogErrorMsgEventHandler handler)
         {
             lock (this)
             {
-                int num;
-                int num2;
+                int count;
+                int i;
                 IPartProgramEvents_SinkHelper helper;
                 if (this.m_aEventSinkHelpers != null)
                 {
-                    num = this.m_aEventSinkHelpers.Count;
-                    num2 = 0;
-                    if (0 < num)
+                    count = this.m_aEventSinkHelpers.Count;
+                    i = 0;
+                    if (0 < count)
                     {
                         do
                         {
-                            helper = (IPartProgramEvents_SinkHelper)this.m_aEventSinkHelpers[num2];
-                            if (((helper.m_OnExecuteDialogErrorMsgDelegate != null) && (helper.m_OnExecuteDialogErrorMsgDelegate.Equals(Delegate) == true)))
+                            helper = (IPartProgramEvents_SinkHelper)this.m_aEventSinkHelpers[i];
+                            if (helper.m_OnExecuteDialogErrorMsgDelegate != null && helper.m_OnExecuteDialogErrorMsgDelegate.Equals(handler))
                             {
-                                this.m_aEventSinkHelpers.RemoveAt(num2);
+                                this.m_aEventSinkHelpers.RemoveAt(i);
                                 this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
-                                if (num > 1)
+                                if (count > 1)
                                 {
                                     return;
                                 }
@@ -351,54 +331,51 @@ namespace PCDLRN
                                 this.m_aEventSinkHelpers = null;
                                 return;
                             }
-                            num2++;
+                            i++;
                         }
-                        while (num2 < num);
+                        while (i < count);
                     }
                 }
             }
         }
 
-        public void add_OnExecuteDialogStatusMsg(IPartProgramEvents_OnExecuteDialogStatusMsgEventHandler Delegate)
+        public void add_OnExecuteDialogStatusMsg(IPartProgramEvents_OnExecuteDialogStatusMsgEventHandler handler)
         {
             lock (this)
             {
                 IPartProgramEvents_SinkHelper helper;
-                int num;
                 if (this.m_ConnectionPoint == null)
                 {
                     this.Init();
                 }
                 helper = new IPartProgramEvents_SinkHelper();
-                num = 0;
-                this.m_ConnectionPoint.Advise(helper, out num);
-                helper.m_dwCookie = num;
-                helper.m_OnExecuteDialogStatusMsgDelegate = (IPartProgramEvents_OnExecuteDialogStatusMsgEventHandler)Delegate;
+                this.m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
+                helper.m_OnExecuteDialogStatusMsgDelegate = handler;
                 this.m_aEventSinkHelpers.Add(helper);
             }
         }
 
-        public void remove_OnExecuteDialogStatusMsg(IPartProgramEvents_OnExecuteDialogStatusMsgEventHandler Delegate)
+        public void remove_OnExecuteDialogStatusMsg(IPartProgramEvents_OnExecuteDialogStatusMsgEventHandler handler)
         {
             lock (this)
             {
-                int num;
-                int num2;
+                int count;
+                int i;
                 IPartProgramEvents_SinkHelper helper;
                 if (this.m_aEventSinkHelpers != null)
                 {
-                    num = this.m_aEventSinkHelpers.Count;
-                    num2 = 0;
-                    if (0 < num)
+                    count = this.m_aEventSinkHelpers.Count;
+                    i = 0;
+                    if (0 < count)
                     {
                         do
                         {
-                            helper = (IPartProgramEvents_SinkHelper)this.m_aEventSinkHelpers[num2];
-                            if (((helper.m_OnExecuteDialogStatusMsgDelegate != null) && (helper.m_OnExecuteDialogStatusMsgDelegate.Equals(Delegate) == true)))
+                            helper = (IPartProgramEvents_SinkHelper)this.m_aEventSinkHelpers[i];
+                            if (helper.m_OnExecuteDialogStatusMsgDelegate != null && helper.m_OnExecuteDialogStatusMsgDelegate.Equals(handler))
                             {
-                                this.m_aEventSinkHelpers.RemoveAt(num2);
+                                this.m_aEventSinkHelpers.RemoveAt(i);
                                 this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
-                                if (num > 1)
+                                if (count > 1)
                                 {
                                     return;
                                 }
@@ -407,54 +384,51 @@ namespace PCDLRN
                                 this.m_aEventSinkHelpers = null;
                                 return;
                             }
-                            num2++;
+                            i++;
                         }
-                        while (num2 < num);
+                        while (i < count);
                     }
                 }
             }
         }
 
-        public void add_OnObjectAboutToExecute2(IPartProgramEvents_OnObjectAboutToExecute2EventHandler Delegate)
+        public void add_OnObjectAboutToExecute2(IPartProgramEvents_OnObjectAboutToExecute2EventHandler handler)
         {
             lock (this)
             {
                 IPartProgramEvents_SinkHelper helper;
-                int num;
                 if (this.m_ConnectionPoint == null)
                 {
                     this.Init();
                 }
                 helper = new IPartProgramEvents_SinkHelper();
-                num = 0;
-                this.m_ConnectionPoint.Advise(helper, out num);
-                helper.m_dwCookie = num;
-                helper.m_OnObjectAboutToExecute2Delegate = (IPartProgramEvents_OnObjectAboutToExecute2EventHandler)Delegate;
+                this.m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
+                helper.m_OnObjectAboutToExecute2Delegate = handler;
                 this.m_aEventSinkHelpers.Add(helper);
             }
         }
 
-        public void remove_OnObjectAboutToExecute2(IPartProgramEvents_OnObjectAboutToExecute2EventHandler Delegate)
+        public void remove_OnObjectAboutToExecute2(IPartProgramEvents_OnObjectAboutToExecute2EventHandler handler)
         {
             lock (this)
             {
-                int num;
-                int num2;
+                int count;
+                int i;
                 IPartProgramEvents_SinkHelper helper;
                 if (this.m_aEventSinkHelpers != null)
                 {
-                    num = this.m_aEventSinkHelpers.Count;
-                    num2 = 0;
-                    if (0 < num)
+                    count = this.m_aEventSinkHelpers.Count;
+                    i = 0;
+                    if (0 < count)
                     {
                         do
                         {
-                            helper = (IPartProgramEvents_SinkHelper)this.m_aEventSinkHelpers[num2];
-                            if (((helper.m_OnObjectAboutToExecute2Delegate != null) && (helper.m_OnObjectAboutToExecute2Delegate.Equals(Delegate) == true)))
+                            helper = (IPartProgramEvents_SinkHelper)this.m_aEventSinkHelpers[i];
+                            if (helper.m_OnObjectAboutToExecute2Delegate != null && helper.m_OnObjectAboutToExecute2Delegate.Equals(handler))
                             {
-                                this.m_aEventSinkHelpers.RemoveAt(num2);
+                                this.m_aEventSinkHelpers.RemoveAt(i);
                                 this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
-                                if (num > 1)
+                                if (count > 1)
                                 {
                                     return;
                                 }
@@ -463,54 +437,51 @@ namespace PCDLRN
                                 this.m_aEventSinkHelpers = null;
                                 return;
                             }
-                            num2++;
+                            i++;
                         }
-                        while (num2 < num);
+                        while (i < count);
                     }
                 }
             }
         }
 
-        public void add_OnObjectExecuted2(IPartProgramEvents_OnObjectExecuted2EventHandler Delegate)
+        public void add_OnObjectExecuted2(IPartProgramEvents_OnObjectExecuted2EventHandler handler)
         {
             lock (this)
             {
                 IPartProgramEvents_SinkHelper helper;
-                int num;
                 if (this.m_ConnectionPoint == null)
                 {
                     this.Init();
                 }
                 helper = new IPartProgramEvents_SinkHelper();
-                num = 0;
-                this.m_ConnectionPoint.Advise(helper, out num);
-                helper.m_dwCookie = num;
-                helper.m_OnObjectExecuted2Delegate = (IPartProgramEvents_OnObjectExecuted2EventHandler)Delegate;
+                this.m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
+                helper.m_OnObjectExecuted2Delegate = handler;
                 this.m_aEventSinkHelpers.Add(helper);
             }
         }
 
-        public void remove_OnObjectExecuted2(IPartProgramEvents_OnObjectExecuted2EventHandler Delegate)
+        public void remove_OnObjectExecuted2(IPartProgramEvents_OnObjectExecuted2EventHandler handler)
         {
             lock (this)
             {
-                int num;
-                int num2;
+                int count;
+                int i;
                 IPartProgramEvents_SinkHelper helper;
                 if (this.m_aEventSinkHelpers != null)
                 {
-                    num = this.m_aEventSinkHelpers.Count;
-                    num2 = 0;
-                    if (0 < num)
+                    count = this.m_aEventSinkHelpers.Count;
+                    i = 0;
+                    if (0 < count)
                     {
                         do
                         {
-                            helper = (IPartProgramEvents_SinkHelper)this.m_aEventSinkHelpers[num2];
-                            if (((helper.m_OnObjectExecuted2Delegate != null) && (helper.m_OnObjectExecuted2Delegate.Equals(Delegate) == true)))
+                            helper = (IPartProgramEvents_SinkHelper)this.m_aEventSinkHelpers[i];
+                            if (helper.m_OnObjectExecuted2Delegate != null && helper.m_OnObjectExecuted2Delegate.Equals(handler))
                             {
-                                this.m_aEventSinkHelpers.RemoveAt(num2);
+                                this.m_aEventSinkHelpers.RemoveAt(i);
                                 this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
-                                if (num > 1)
+                                if (count > 1)
                                 {
                                     return;
                                 }
@@ -519,54 +490,51 @@ namespace PCDLRN
                                 this.m_aEventSinkHelpers = null;
                                 return;
                             }
-                            num2++;
+                            i++;
                         }
-                        while (num2 < num);
+                        while (i < count);
                     }
                 }
             }
         }
 
-        public void add_OnWorkOffset(IPartProgramEvents_OnWorkOffsetEventHandler Delegate)
+        public void add_OnWorkOffset(IPartProgramEvents_OnWorkOffsetEventHandler handler)
         {
             lock (this)
             {
                 IPartProgramEvents_SinkHelper helper;
-                int num;
                 if (this.m_ConnectionPoint == null)
                 {
                     this.Init();
                 }
                 helper = new IPartProgramEvents_SinkHelper();
-                num = 0;
-                this.m_ConnectionPoint.Advise(helper, out num);
-                helper.m_dwCookie = num;
-                helper.m_OnWorkOffsetDelegate = (IPartProgramEvents_OnWorkOffsetEventHandler)Delegate;
+                this.m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
+                helper.m_OnWorkOffsetDelegate = handler;
                 this.m_aEventSinkHelpers.Add(helper);
             }
         }
 
-        public void remove_OnWorkOffset(IPartProgramEvents_OnWorkOffsetEventHandler Delegate)
+        public void remove_OnWorkOffset(IPartProgramEvents_OnWorkOffsetEventHandler handler)
         {
             lock (this)
             {
-                int num;
-                int num2;
+                int count;
+                int i;
                 IPartProgramEvents_SinkHelper helper;
                 if (this.m_aEventSinkHelpers != null)
                 {
-                    num = this.m_aEventSinkHelpers.Count;
-                    num2 = 0;
-                    if (0 < num)
+                    count = this.m_aEventSinkHelpers.Count;
+                    i = 0;
+                    if (0 < count)
                     {
                         do
                         {
-                            helper = (IPartProgramEvents_SinkHelper)this.m_aEventSinkHelpers[num2];
-                            if (((helper.m_OnWorkOffsetDelegate != null) && (helper.m_OnWorkOffsetDelegate.Equals(Delegate) == true)))
+                            helper = (IPartProgramEvents_SinkHelper)this.m_aEventSinkHelpers[i];
+                            if (helper.m_OnWorkOffsetDelegate != null && helper.m_OnWorkOffsetDelegate.Equals(handler))
                             {
-                                this.m_aEventSinkHelpers.RemoveAt(num2);
+                                this.m_aEventSinkHelpers.RemoveAt(i);
                                 this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
-                                if (num > 1)
+                                if (count > 1)
                                 {
                                     return;
                                 }
@@ -575,54 +543,51 @@ namespace PCDLRN
                                 this.m_aEventSinkHelpers = null;
                                 return;
                             }
-                            num2++;
+                            i++;
                         }
-                        while (num2 < num);
+                        while (i < count);
                     }
                 }
             }
         }
 
-        public void add_OnToolOffset(IPartProgramEvents_OnToolOffsetEventHandler Delegate)
+        public void add_OnToolOffset(IPartProgramEvents_OnToolOffsetEventHandler handler)
         {
             lock (this)
             {
                 IPartProgramEvents_SinkHelper helper;
-                int num;
                 if (this.m_ConnectionPoint == null)
                 {
                     this.Init();
                 }
                 helper = new IPartProgramEvents_SinkHelper();
-                num = 0;
-                this.m_ConnectionPoint.Advise(helper, out num);
-                helper.m_dwCookie = num;
-                helper.m_OnToolOffsetDelegate = (IPartProgramEvents_OnToolOffsetEventHandler)Delegate;
+                this.m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
+                helper.m_OnToolOffsetDelegate = handler;
                 this.m_aEventSinkHelpers.Add(helper);
             }
         }
 
-        public void remove_OnToolOffset(IPartProgramEvents_OnToolOffsetEventHandler Delegate)
+        public void remove_OnToolOffset(IPartProgramEvents_OnToolOffsetEventHandler handler)
         {
             lock (this)
             {
-                int num;
-                int num2;
+                int count;
+                int i;
                 IPartProgramEvents_SinkHelper helper;
                 if (this.m_aEventSinkHelpers != null)
                 {
-                    num = this.m_aEventSinkHelpers.Count;
-                    num2 = 0;
-                    if (0 < num)
+                    count = this.m_aEventSinkHelpers.Count;
+                    i = 0;
+                    if (0 < count)
                     {
                         do
                         {
-                            helper = (IPartProgramEvents_SinkHelper)this.m_aEventSinkHelpers[num2];
-                            if (((helper.m_OnToolOffsetDelegate != null) && (helper.m_OnToolOffsetDelegate.Equals(Delegate) == true)))
+                            helper = (IPartProgramEvents_SinkHelper)this.m_aEventSinkHelpers[i];
+                            if (helper.m_OnToolOffsetDelegate != null && helper.m_OnToolOffsetDelegate.Equals(handler))
                             {
-                                this.m_aEventSinkHelpers.RemoveAt(num2);
+                                this.m_aEventSinkHelpers.RemoveAt(i);
                                 this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
-                                if (num > 1)
+                                if (count > 1)
                                 {
                                     return;
                                 }
@@ -631,54 +596,51 @@ namespace PCDLRN
                                 this.m_aEventSinkHelpers = null;
                                 return;
                             }
-                            num2++;
+                            i++;
                         }
-                        while (num2 < num);
+                        while (i < count);
                     }
                 }
             }
         }
 
-        public void add_OnWriteCncVar(IPartProgramEvents_OnWriteCncVarEventHandler Delegate)
+        public void add_OnWriteCncVar(IPartProgramEvents_OnWriteCncVarEventHandler handler)
         {
             lock (this)
             {
                 IPartProgramEvents_SinkHelper helper;
-                int num;
                 if (this.m_ConnectionPoint == null)
                 {
                     this.Init();
                 }
                 helper = new IPartProgramEvents_SinkHelper();
-                num = 0;
-                this.m_ConnectionPoint.Advise(helper, out num);
-                helper.m_dwCookie = num;
-                helper.m_OnWriteCncVarDelegate = (IPartProgramEvents_OnWriteCncVarEventHandler)Delegate;
+                this.m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
+                helper.m_OnWriteCncVarDelegate = handler;
                 this.m_aEventSinkHelpers.Add(helper);
             }
         }
 
-        public void remove_OnWriteCncVar(IPartProgramEvents_OnWriteCncVarEventHandler Delegate)
+        public void remove_OnWriteCncVar(IPartProgramEvents_OnWriteCncVarEventHandler handler)
         {
             lock (this)
             {
-                int num;
-                int num2;
+                int count;
+                int i;
                 IPartProgramEvents_SinkHelper helper;
                 if (this.m_aEventSinkHelpers != null)
                 {
-                    num = this.m_aEventSinkHelpers.Count;
-                    num2 = 0;
-                    if (0 < num)
+                    count = this.m_aEventSinkHelpers.Count;
+                    i = 0;
+                    if (0 < count)
                     {
                         do
                         {
-                            helper = (IPartProgramEvents_SinkHelper)this.m_aEventSinkHelpers[num2];
-                            if (((helper.m_OnWriteCncVarDelegate != null) && (helper.m_OnWriteCncVarDelegate.Equals(Delegate) == true)))
+                            helper = (IPartProgramEvents_SinkHelper)this.m_aEventSinkHelpers[i];
+                            if (helper.m_OnWriteCncVarDelegate != null && helper.m_OnWriteCncVarDelegate.Equals(handler))
                             {
-                                this.m_aEventSinkHelpers.RemoveAt(num2);
+                                this.m_aEventSinkHelpers.RemoveAt(i);
                                 this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
-                                if (num > 1)
+                                if (count > 1)
                                 {
                                     return;
                                 }
@@ -687,54 +649,51 @@ namespace PCDLRN
                                 this.m_aEventSinkHelpers = null;
                                 return;
                             }
-                            num2++;
+                            i++;
                         }
-                        while (num2 < num);
+                        while (i < count);
                     }
                 }
             }
         }
 
-        public void add_OnReadCncVar(IPartProgramEvents_OnReadCncVarEventHandler Delegate)
+        public void add_OnReadCncVar(IPartProgramEvents_OnReadCncVarEventHandler handler)
         {
             lock (this)
             {
                 IPartProgramEvents_SinkHelper helper;
-                int num;
                 if (this.m_ConnectionPoint == null)
                 {
                     this.Init();
                 }
                 helper = new IPartProgramEvents_SinkHelper();
-                num = 0;
-                this.m_ConnectionPoint.Advise(helper, out num);
-                helper.m_dwCookie = num;
-                helper.m_OnReadCncVarDelegate = (IPartProgramEvents_OnReadCncVarEventHandler)Delegate;
+                this.m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
+                helper.m_OnReadCncVarDelegate = handler;
                 this.m_aEventSinkHelpers.Add(helper);
             }
         }
 
-        public void remove_OnReadCncVar(IPartProgramEvents_OnReadCncVarEventHandler Delegate)
+        public void remove_OnReadCncVar(IPartProgramEvents_OnReadCncVarEventHandler handler)
         {
             lock (this)
             {
-                int num;
-                int num2;
+                int count;
+                int i;
                 IPartProgramEvents_SinkHelper helper;
                 if (this.m_aEventSinkHelpers != null)
                 {
-                    num = this.m_aEventSinkHelpers.Count;
-                    num2 = 0;
-                    if (0 < num)
+                    count = this.m_aEventSinkHelpers.Count;
+                    i = 0;
+                    if (0 < count)
                     {
                         do
                         {
-                            helper = (IPartProgramEvents_SinkHelper)this.m_aEventSinkHelpers[num2];
-                            if (((helper.m_OnReadCncVarDelegate != null) && (helper.m_OnReadCncVarDelegate.Equals(Delegate) == true)))
+                            helper = (IPartProgramEvents_SinkHelper)this.m_aEventSinkHelpers[i];
+                            if (helper.m_OnReadCncVarDelegate != null && helper.m_OnReadCncVarDelegate.Equals(handler))
                             {
-                                this.m_aEventSinkHelpers.RemoveAt(num2);
+                                this.m_aEventSinkHelpers.RemoveAt(i);
                                 this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
-                                if (num > 1)
+                                if (count > 1)
                                 {
                                     return;
                                 }
@@ -743,54 +702,51 @@ namespace PCDLRN
                                 this.m_aEventSinkHelpers = null;
                                 return;
                             }
-                            num2++;
+                            i++;
                         }
-                        while (num2 < num);
+                        while (i < count);
                     }
                 }
             }
         }
 
-        public void add_OnGuess(IPartProgramEvents_OnGuessEventHandler Delegate)
+        public void add_OnGuess(IPartProgramEvents_OnGuessEventHandler handler)
         {
             lock (this)
             {
                 IPartProgramEvents_SinkHelper helper;
-                int num;
                 if (this.m_ConnectionPoint == null)
                 {
                     this.Init();
                 }
                 helper = new IPartProgramEvents_SinkHelper();
-                num = 0;
-                this.m_ConnectionPoint.Advise(helper, out num);
-                helper.m_dwCookie = num;
-                helper.m_OnGuessDelegate = (IPartProgramEvents_OnGuessEventHandler)Delegate;
+                this.m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
+                helper.m_OnGuessDelegate = handler;
                 this.m_aEventSinkHelpers.Add(helper);
             }
         }
 
-        public void remove_OnGuess(IPartProgramEvents_OnGuessEventHandler Delegate)
+        public void remove_OnGuess(IPartProgramEvents_OnGuessEventHandler handler)
         {
             lock (this)
             {
-                int num;
-                int num2;
+                int count;
+                int i;
                 IPartProgramEvents_SinkHelper helper;
                 if (this.m_aEventSinkHelpers != null)
                 {
-                    num = this.m_aEventSinkHelpers.Count;
-                    num2 = 0;
-                    if (0 < num)
+                    count = this.m_aEventSinkHelpers.Count;
+                    i = 0;
+                    if (0 < count)
                     {
                         do
                         {
-                            helper = (IPartProgramEvents_SinkHelper)this.m_aEventSinkHelpers[num2];
-                            if (((helper.m_OnGuessDelegate != null) && (helper.m_OnGuessDelegate.Equals(Delegate) == true)))
+                            helper = (IPartProgramEvents_SinkHelper)this.m_aEventSinkHelpers[i];
+                            if (helper.m_OnGuessDelegate != null && helper.m_OnGuessDelegate.Equals(handler))
                             {
-                                this.m_aEventSinkHelpers.RemoveAt(num2);
+                                this.m_aEventSinkHelpers.RemoveAt(i);
                                 this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
-                                if (num > 1)
+                                if (count > 1)
                                 {
                                     return;
                                 }
@@ -799,9 +755,9 @@ namespace PCDLRN
                                 this.m_aEventSinkHelpers = null;
                                 return;
                             }
-                            num2++;
+                            i++;
                         }
-                        while (num2 < num);
+                        while (i < count);
                     }
                 }
             }
@@ -809,11 +765,9 @@ namespace PCDLRN
 
 
 
-        // Other methods 
-
-        public IPartProgramEvents_EventProvider(object ConnectionPointContainer)
+        public IPartProgramEvents_EventProvider(object container)
         {
-            this.m_ConnectionPointContainer = (System.Runtime.InteropServices.ComTypes.IConnectionPointContainer)ConnectionPointContainer;
+            this.m_ConnectionPointContainer = (System.Runtime.InteropServices.ComTypes.IConnectionPointContainer)container;
         }
 
         public void Dispose()

@@ -54,19 +54,19 @@ namespace PCDLRN
             this.m_OnGuessDelegate = null;
         }
 
-        public void OnObjectAboutToExecute(Command a)
+        public void OnObjectAboutToExecute(Command command)
         {
             if (this.m_OnObjectAboutToExecuteDelegate != null)
             {
-                this.m_OnObjectAboutToExecuteDelegate(a);
+                this.m_OnObjectAboutToExecuteDelegate(command);
             }
         }
 
-        public void OnObjectExecuted(Command a)
+        public void OnObjectExecuted(Command command)
         {
             if (this.m_OnObjectExecutedDelegate != null)
             {
-                this.m_OnObjectExecutedDelegate(a);
+                this.m_OnObjectExecutedDelegate(command);
             }
         }
 
@@ -78,91 +78,91 @@ namespace PCDLRN
             }
         }
 
-        public void OnEndExecution(int a)
+        public void OnEndExecution(int terminationType)
         {
             if (this.m_OnEndExecutionDelegate != null)
             {
-                this.m_OnEndExecutionDelegate(a);
+                this.m_OnEndExecutionDelegate(terminationType);
             }
         }
 
-        public void OnAddObject(Command a)
+        public void OnAddObject(Command command)
         {
             if (this.m_OnAddObjectDelegate != null)
             {
-                this.m_OnAddObjectDelegate(a);
+                this.m_OnAddObjectDelegate(command);
             }
         }
 
-        public void OnExecuteDialogErrorMsg(string a)
+        public void OnExecuteDialogErrorMsg(string errorMsg)
         {
             if (this.m_OnExecuteDialogErrorMsgDelegate != null)
             {
-                this.m_OnExecuteDialogErrorMsgDelegate(a);
+                this.m_OnExecuteDialogErrorMsgDelegate(errorMsg);
             }
         }
 
-        public void OnExecuteDialogStatusMsg(string a)
+        public void OnExecuteDialogStatusMsg(string statusMsg)
         {
             if (this.m_OnExecuteDialogStatusMsgDelegate != null)
             {
-                this.m_OnExecuteDialogStatusMsgDelegate(a);
+                this.m_OnExecuteDialogStatusMsgDelegate(statusMsg);
             }
         }
 
-        public void OnObjectAboutToExecute2(Command a, int b)
+        public void OnObjectAboutToExecute2(Command command, int arm)
         {
             if (this.m_OnObjectAboutToExecute2Delegate != null)
             {
-                this.m_OnObjectAboutToExecute2Delegate(a, b);
+                this.m_OnObjectAboutToExecute2Delegate(command, arm);
             }
         }
 
-        public void OnObjectExecuted2(Command a, int b)
+        public void OnObjectExecuted2(Command command, int arm)
         {
             if (this.m_OnObjectExecuted2Delegate != null)
             {
-                this.m_OnObjectExecuted2Delegate(a, b);
+                this.m_OnObjectExecuted2Delegate(command, arm);
             }
         }
 
-        public void OnWorkOffset(double a, double b, double c, double d, double e, double f, string g, string h, string i)
+        public void OnWorkOffset(double dX, double dY, double dZ, double rx, double ry, double rz, string file, string progname, string gcode)
         {
             if (this.m_OnWorkOffsetDelegate != null)
             {
-                this.m_OnWorkOffsetDelegate(a, b, c, d, e, f, g, h, i);
+                this.m_OnWorkOffsetDelegate(dX, dY, dZ, rx, ry, rz, file, progname, gcode);
             }
         }
 
-        public void OnToolOffset(double a, double b, string c, string d, string e)
+        public void OnToolOffset(double dd, double dl, string file, string progname, string toolNumber)
         {
             if (this.m_OnToolOffsetDelegate != null)
             {
-                this.m_OnToolOffsetDelegate(a, b, c, d, e);
+                this.m_OnToolOffsetDelegate(dd, dl, file, progname, toolNumber);
             }
         }
 
-        public void OnWriteCncVar(int a, double b)
+        public void OnWriteCncVar(int index, double val)
         {
             if (this.m_OnWriteCncVarDelegate != null)
             {
-                this.m_OnWriteCncVarDelegate(a, b);
+                this.m_OnWriteCncVarDelegate(index, val);
             }
         }
 
-        public void OnReadCncVar(int a, ref double b)
+        public void OnReadCncVar(int index, ref double pval)
         {
             if (this.m_OnReadCncVarDelegate != null)
             {
-                this.m_OnReadCncVarDelegate(a, out b);
+                this.m_OnReadCncVarDelegate(index, out pval);
             }
         }
 
-        public void OnGuess(Command a, int b)
+        public void OnGuess(Command command, int arm)
         {
             if (this.m_OnGuessDelegate != null)
             {
-                this.m_OnGuessDelegate(a, b);
+                this.m_OnGuessDelegate(command, arm);
             }
         }
     }
