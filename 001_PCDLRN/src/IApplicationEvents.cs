@@ -5,8 +5,8 @@ namespace PCDLRN
     
     
     [Guid("bb208e07-c78f-11d3-91b7-00c04f796327")]
-    [TypeLibType(4096)]
-    [InterfaceType(2)]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable)]
+    [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
     [ComImport()]
     public interface IApplicationEvents
     {
@@ -284,8 +284,8 @@ namespace PCDLRN
         [MarshalAs(UnmanagedType.BStr)] string Msg);
     
     [Guid("6DCF14B7-782B-46FC-998C-648E8446F579")]
-    [TypeLibType(4096)]
-    [InterfaceType(2)]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable)]
+    [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
     [ComImport()]
     public interface IApplicationSettings
     {
@@ -300,8 +300,8 @@ namespace PCDLRN
     }
 
     [Guid("f7aa5e3c-0b88-4a1c-adb7-382afe884894")]
-    [TypeLibType(4096)]
-    [InterfaceType(2)]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable)]
+    [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
     [ComImport()]
     public interface IArray
     {
@@ -326,8 +326,8 @@ namespace PCDLRN
     }
     
     [Guid("75ef6198-a979-11d2-9158-00c04f796327")]
-    [TypeLibType(4096)]
-    [InterfaceType(2)]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable)]
+    [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
     [ComImport()]
     public interface IArrayIndex
     {

@@ -4,7 +4,7 @@ namespace PCDLRN
     using System.Runtime.CompilerServices;
     using System.Runtime.InteropServices;
 
-    [TypeLibType((short) 0x1000), Guid("6DD103A4-28C4-11D2-910D-00C04F796327"), ComImport, InterfaceType((short) 2)]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable), Guid("6DD103A4-28C4-11D2-910D-00C04F796327"), ComImport, InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
     public interface IBasicScan
     {
         [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig), DispId(0x12)]

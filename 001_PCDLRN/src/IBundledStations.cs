@@ -5,7 +5,7 @@ namespace PCDLRN
     using System.Runtime.CompilerServices;
     using System.Runtime.InteropServices;
 
-    [DefaultMember("_Item"), Guid("1A0EA100-B0A0-4F0F-9A57-7316B2692FF8"), ComImport, InterfaceType((short) 2), TypeLibType((short) 0x1000)]
+    [DefaultMember("_Item"), Guid("1A0EA100-B0A0-4F0F-9A57-7316B2692FF8"), ComImport, InterfaceType(ComInterfaceType.InterfaceIsIDispatch), TypeLibType(TypeLibTypeFlags.FDispatchable)]
     public interface IBundledStations
     {
         [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig), DispId(6)]

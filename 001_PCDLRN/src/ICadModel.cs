@@ -4,7 +4,7 @@ namespace PCDLRN
     using System.Runtime.CompilerServices;
     using System.Runtime.InteropServices;
 
-    [ComImport, TypeLibType((short) 0x1000), InterfaceType((short) 2), Guid("708019DD-9211-40D6-AA5B-AACC08814146")]
+    [ComImport, TypeLibType(TypeLibTypeFlags.FDispatchable), InterfaceType(ComInterfaceType.InterfaceIsIDispatch), Guid("708019DD-9211-40D6-AA5B-AACC08814146")]
     public interface ICadModel
     {
         [DispId(1), MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]

@@ -5,7 +5,7 @@ namespace PCDLRN
     using System.Runtime.CompilerServices;
     using System.Runtime.InteropServices;
 
-    [Guid("584D132E-E21E-4415-A698-3BBE30E891BD"), ComImport, InterfaceType((short) 2), TypeLibType((short) 0x1000), DefaultMember("_Item")]
+    [Guid("584D132E-E21E-4415-A698-3BBE30E891BD"), ComImport, InterfaceType(ComInterfaceType.InterfaceIsIDispatch), TypeLibType(TypeLibTypeFlags.FDispatchable), DefaultMember("_Item")]
     public interface ICadPointsOnSurface
     {
         [DispId(4), MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]

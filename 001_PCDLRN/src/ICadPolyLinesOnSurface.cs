@@ -5,7 +5,7 @@ namespace PCDLRN
     using System.Runtime.CompilerServices;
     using System.Runtime.InteropServices;
 
-    [DefaultMember("_Item"), ComImport, InterfaceType((short) 2), TypeLibType((short) 0x1000), Guid("66A57E07-3E65-4855-86A9-5C09D402F3B8")]
+    [DefaultMember("_Item"), ComImport, InterfaceType(ComInterfaceType.InterfaceIsIDispatch), TypeLibType(TypeLibTypeFlags.FDispatchable), Guid("66A57E07-3E65-4855-86A9-5C09D402F3B8")]
     public interface ICadPolyLinesOnSurface
     {
         [DispId(4), MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]

@@ -5,7 +5,7 @@ namespace PCDLRN
     using System.Runtime.CompilerServices;
     using System.Runtime.InteropServices;
 
-    [ComImport, DefaultMember("_Visible"), Guid("01F079F1-0209-11D2-A88A-482A06000000"), TypeLibType((short) 0x1000), InterfaceType((short) 2)]
+    [ComImport, DefaultMember("_Visible"), Guid("01F079F1-0209-11D2-A88A-482A06000000"), TypeLibType(TypeLibTypeFlags.FDispatchable), InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
     public interface ICadWindow
     {
         [DispId(8), MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]

@@ -5,7 +5,7 @@ namespace PCDLRN
     using System.Runtime.CompilerServices;
     using System.Runtime.InteropServices;
 
-    [ComImport, DefaultMember("_Item"), InterfaceType((short) 2), TypeLibType((short) 0x1000), Guid("01F079F4-0209-11D2-A88A-482A06000000")]
+    [ComImport, DefaultMember("_Item"), InterfaceType(ComInterfaceType.InterfaceIsIDispatch), TypeLibType(TypeLibTypeFlags.FDispatchable), Guid("01F079F4-0209-11D2-A88A-482A06000000")]
     public interface ICadWindows
     {
         [DispId(5), MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]

@@ -5,7 +5,7 @@ namespace PCDLRN
     using System.Runtime.CompilerServices;
     using System.Runtime.InteropServices;
 
-    [InterfaceType((short) 2), Guid("520416B6-026F-45AD-B4F7-4FD732E58CA2"), ComImport, DefaultMember("_Standard"), TypeLibType((short) 0x1000)]
+    [InterfaceType(ComInterfaceType.InterfaceIsIDispatch), Guid("520416B6-026F-45AD-B4F7-4FD732E58CA2"), ComImport, DefaultMember("_Standard"), TypeLibType(TypeLibTypeFlags.FDispatchable)]
     public interface IColor
     {
         [DispId(10), MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig)]

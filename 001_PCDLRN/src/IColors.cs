@@ -4,7 +4,7 @@ namespace PCDLRN
     using System.Runtime.CompilerServices;
     using System.Runtime.InteropServices;
 
-    [Guid("5B072B9E-E710-4D7A-9281-762E6DE2915E"), TypeLibType((short) 0x1000), InterfaceType((short) 2), ComImport]
+    [Guid("5B072B9E-E710-4D7A-9281-762E6DE2915E"), TypeLibType(TypeLibTypeFlags.FDispatchable), InterfaceType(ComInterfaceType.InterfaceIsIDispatch), ComImport]
     public interface IColors
     {
         [MethodImpl(MethodImplOptions.InternalCall | MethodImplOptions.PreserveSig), DispId(9)]

@@ -1,6 +1,6 @@
 namespace PCDLRN {
     [System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsDual)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4096)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
     [System.Runtime.InteropServices.GuidAttribute("EB3ECBE0-0B76-11D2-94F0-0060084043B5")]
     [System.Runtime.InteropServices.ComImportAttribute()]
     public interface IFlowControlCmd {

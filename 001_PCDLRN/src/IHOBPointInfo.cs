@@ -1,6 +1,6 @@
 namespace PCDLRN {
     [System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsDual)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4096)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
     [System.Runtime.InteropServices.GuidAttribute("80328CB9-F862-45DE-B655-C0654B349D10")]
     [System.Runtime.InteropServices.ComImportAttribute()]
     public interface IHOBPointInfo {

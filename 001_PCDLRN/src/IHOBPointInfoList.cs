@@ -1,6 +1,6 @@
 namespace PCDLRN {
     [System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsDual)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4096)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
     [System.Runtime.InteropServices.GuidAttribute("C838CEFB-9F7A-40CC-96FB-328778919190")]
     [System.Runtime.InteropServices.ComImportAttribute()]
     public interface IHOBPointInfoList {

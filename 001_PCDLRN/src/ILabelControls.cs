@@ -3,7 +3,7 @@ namespace PCDLRN {
     
     
     [System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsDual)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4096)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
     [System.Reflection.DefaultMemberAttribute("_Item")]
     [System.Runtime.InteropServices.GuidAttribute("FD022274-F973-4EFE-B501-820DE68643BB")]
     [System.Runtime.InteropServices.ComImportAttribute()]

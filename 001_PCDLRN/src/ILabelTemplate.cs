@@ -3,7 +3,7 @@ namespace PCDLRN {
     
     
     [System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsDual)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4096)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
     [System.Reflection.DefaultMemberAttribute("_Name")]
     [System.Runtime.InteropServices.GuidAttribute("FC615129-17F1-4118-879C-B6DC39182860")]
     [System.Runtime.InteropServices.ComImportAttribute()]

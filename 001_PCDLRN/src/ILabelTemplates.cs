@@ -3,7 +3,7 @@ namespace PCDLRN {
     
     
     [System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsDual)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4096)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
     [System.Reflection.DefaultMemberAttribute("_Item")]
     [System.Runtime.InteropServices.GuidAttribute("C788B6D9-F58D-404F-9903-E0D75F641474")]
     [System.Runtime.InteropServices.ComImportAttribute()]

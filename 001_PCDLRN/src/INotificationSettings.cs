@@ -1,6 +1,6 @@
 namespace PCDLRN {
     [System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsDual)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4096)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
     [System.Runtime.InteropServices.GuidAttribute("AE84B3BC-577F-4FE9-BD35-8011A2C7C29D")]
     [System.Runtime.InteropServices.ComImportAttribute()]
     public interface INotificationSettings {

@@ -8,7 +8,7 @@ namespace PCDLRN {
     [System.Runtime.InteropServices.GuidAttribute("B3996797-3DB3-461A-971D-33D817AED50F")]
     [System.Reflection.DefaultMemberAttribute("_Item")]
     [System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4096)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
     public interface IPages {
         
         #region Methods

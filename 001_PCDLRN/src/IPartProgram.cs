@@ -8,7 +8,7 @@ namespace PCDLRN {
     [System.Runtime.InteropServices.GuidAttribute("0699769F-B3D6-11D1-AF79-004005421EEC")]
     [System.Reflection.DefaultMemberAttribute("_Name")]
     [System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4096)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
     public interface IPartProgram {
         
         #region Methods

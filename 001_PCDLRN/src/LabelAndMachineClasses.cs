@@ -20,7 +20,7 @@ namespace PCDLRN
         bool SetArrayIndexValue(int index, [MarshalAs(UnmanagedType.Interface)] Variable Variable);
     }
 
-    [Guid("F83B63E2-876F-4157-ABC4-1EC69703DE34"), DefaultMember("_Item"), ClassInterface(ClassInterfaceType.None), TypeLibType((short) 2), ComImport]
+    [Guid("F83B63E2-876F-4157-ABC4-1EC69703DE34"), DefaultMember("_Item"), ClassInterface(ClassInterfaceType.None), TypeLibType(TypeLibTypeFlags.FCanCreate), ComImport]
     public class LabelControlsClass : ILabelControls, LabelControls
     {
         [return: MarshalAs(UnmanagedType.IDispatch)]
@@ -36,7 +36,7 @@ namespace PCDLRN
         public virtual extern object _Item([MarshalAs(UnmanagedType.Struct)] object NameOrNumber);
     }
 
-    [Guid("D7954947-6BB2-4576-B613-FB08D0F24668"), DefaultMember("_Name"), TypeLibType((short) 2), ComImport, ClassInterface(ClassInterfaceType.None)]
+    [Guid("D7954947-6BB2-4576-B613-FB08D0F24668"), DefaultMember("_Name"), TypeLibType(TypeLibTypeFlags.FCanCreate), ComImport, ClassInterface(ClassInterfaceType.None)]
     public class LabelTemplateClass : ILabelTemplate, LabelTemplate
     {
         [PreserveSig, MethodImpl(MethodImplOptions.InternalCall), DispId(7)]
@@ -47,7 +47,7 @@ namespace PCDLRN
         public virtual extern void Close();
     }
 
-    [Guid("D1B75762-12F4-43FF-917D-DEDBB93BA3BB"), TypeLibType((short) 2), ClassInterface(ClassInterfaceType.None), ComImport, DefaultMember("_Item")]
+    [Guid("D1B75762-12F4-43FF-917D-DEDBB93BA3BB"), TypeLibType(TypeLibTypeFlags.FCanCreate), ClassInterface(ClassInterfaceType.None), ComImport, DefaultMember("_Item")]
     public class LabelTemplatesClass : ILabelTemplates, LabelTemplates
     {
         [return: MarshalAs(UnmanagedType.Interface)]
@@ -80,7 +80,7 @@ namespace PCDLRN
         PCD_ROTAB = 0x5e
     }
 
-    [ComImport, ClassInterface(ClassInterfaceType.None), Guid("72555406-EC03-11D1-94C4-0060084043B5"), DefaultMember("_Name"), TypeLibType((short) 2), ComSourceInterfaces("PCDLRN.IMachineEvents\0\0")]
+    [ComImport, ClassInterface(ClassInterfaceType.None), Guid("72555406-EC03-11D1-94C4-0060084043B5"), DefaultMember("_Name"), TypeLibType(TypeLibTypeFlags.FCanCreate), ComSourceInterfaces("PCDLRN.IMachineEvents\0\0")]
     public class MachineClass : IMachine, Machine, IMachineEvents_Event
     {
         [return: MarshalAs(UnmanagedType.Interface)]
@@ -108,7 +108,7 @@ namespace PCDLRN
         public virtual extern event IMachineEvents_ReadoutExtEventHandler ReadoutExt;
     }
 
-    [DefaultMember("_Item"), ComImport, TypeLibType((short) 2), ClassInterface(ClassInterfaceType.None), Guid("72555409-EC03-11D1-94C4-0060084043B5")]
+    [DefaultMember("_Item"), ComImport, TypeLibType(TypeLibTypeFlags.FCanCreate), ClassInterface(ClassInterfaceType.None), Guid("72555409-EC03-11D1-94C4-0060084043B5")]
     public class MachinesClass : IMachines, Machines
     {
         [return: MarshalAs(UnmanagedType.Interface)]
@@ -119,14 +119,14 @@ namespace PCDLRN
         public virtual extern Machine _Item([MarshalAs(UnmanagedType.Struct)] object NameorNum);
     }
 
-    [ComImport, ClassInterface(ClassInterfaceType.None), TypeLibType((short) 2), Guid("112BE1A6-C99B-11D5-ACCD-004005A2DBB9")]
+    [ComImport, ClassInterface(ClassInterfaceType.None), TypeLibType(TypeLibTypeFlags.FCanCreate), Guid("112BE1A6-C99B-11D5-ACCD-004005A2DBB9")]
     public class MasterSlaveDlgClass : IMasterSlaveDialog, MasterSlaveDlg
     {
         [PreserveSig, DispId(11), MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern int Calibrate();
     }
 
-    [TypeLibType((short) 2), ClassInterface(ClassInterfaceType.None), Guid("0A111C9C-474E-4F5A-8AAF-7DF84CD398AC"), ComImport]
+    [TypeLibType(TypeLibTypeFlags.FCanCreate), ClassInterface(ClassInterfaceType.None), Guid("0A111C9C-474E-4F5A-8AAF-7DF84CD398AC"), ComImport]
     public class NotificationSettingsClass : INotificationSettings, NotificationSettings
     {
         [PreserveSig, DispId(2), MethodImpl(MethodImplOptions.InternalCall)]

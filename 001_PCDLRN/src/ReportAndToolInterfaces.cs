@@ -7,7 +7,7 @@ namespace PCDLRN
     [ComImport()]
     [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
     [Guid("709B1A9A-0E64-4255-A9AD-FC6F50508567")]
-    [TypeLibType((short)4096)]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable)]
     public interface IReportData
     {    
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
@@ -91,7 +91,7 @@ namespace PCDLRN
     [ComImport()]
     [Guid("49B8EF53-B14E-4A41-A88A-733C51964712")]
     [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
-    [TypeLibType((short)4096)]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable)]
     [DefaultMemberAttribute("_Name")]
     public interface IReportTemplate
     {    
@@ -111,7 +111,7 @@ namespace PCDLRN
     [ComImport()]
     [Guid("CEED993E-7A5F-49C5-862D-85D30DDB1EE1")]
     [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
-    [TypeLibType((short)4096)]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable)]
     [DefaultMemberAttribute("_Item")]
     public interface IReportTemplates
     {    
@@ -139,7 +139,7 @@ namespace PCDLRN
     [ComImport()]
     [Guid("9BA4E2E1-668C-4C94-A523-501F7515474A")]
     [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
-    [TypeLibType((short)4096)]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable)]
     public interface IReportWindow
     {    
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
@@ -191,7 +191,7 @@ namespace PCDLRN
     [ComImport()]
     [Guid("B72DB878-07CD-4D6A-BF88-5E2DA954C2D9")]
     [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
-    [TypeLibType((short)4096)]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable)]
     [DefaultMemberAttribute("_Item")]
     public interface ISections
     {    
@@ -223,7 +223,7 @@ namespace PCDLRN
     [ComImport()]
     [Guid("D0BC0E76-AA4C-11D2-9158-00C04F796327")]
     [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
-    [TypeLibType((short)4096)]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable)]
     public interface IStatistics
     {    
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
@@ -247,7 +247,7 @@ namespace PCDLRN
     [ComImport()]
     [Guid("AC0A42F6-617F-404A-B5FD-8612A9DBB92F")]
     [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
-    [TypeLibType((short)4096)]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable)]
     public interface IStrategies
     {    
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
@@ -271,7 +271,7 @@ namespace PCDLRN
     [ComImport()]
     [Guid("2B25D782-AE2B-4EA0-BF00-E187C407A953")]
     [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
-    [TypeLibType((short)4096)]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable)]
     [DefaultMemberAttribute("_Item")]
     public interface ITargets
     {    
@@ -297,7 +297,7 @@ namespace PCDLRN
     [ComImport()]
     [Guid("D0BC0E6D-AA4C-11D2-9158-00C04F796327")]
     [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
-    [TypeLibType((short)4096)]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable)]
     public interface ITempComp
     {    
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
@@ -312,7 +312,7 @@ namespace PCDLRN
     [ComImport()]
     [Guid("FCCF1ACA-FA24-11D1-94DC-0060084043B5")]
     [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
-    [TypeLibType((short)4096)]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable)]
     public interface ITip
     {    
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
@@ -323,7 +323,7 @@ namespace PCDLRN
     [ComImport()]
     [Guid("FCCF1AC7-FA24-11D1-94DC-0060084043B5")]
     [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
-    [TypeLibType((short)4096)]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable)]
     [DefaultMemberAttribute("_Item")]
     public interface ITips
     {    
@@ -349,7 +349,7 @@ namespace PCDLRN
     [ComImport()]
     [Guid("5C4DEB86-82ED-460B-9861-990503BF692D")]
     [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
-    [TypeLibType((short)4096)]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable)]
     [DefaultMemberAttribute("_Item")]
     public interface IToolkitInternalCommands
     {    
@@ -367,7 +367,7 @@ namespace PCDLRN
     [ComImport()]
     [Guid("FCCF1ADF-FA24-11D1-94DC-0060084043B5")]
     [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
-    [TypeLibType((short)4096)]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable)]
     [DefaultMemberAttribute("_Item")]
     public interface ITools
     {    
