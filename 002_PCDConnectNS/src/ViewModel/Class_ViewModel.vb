@@ -128,11 +128,10 @@ namespace ViewModel
         ''' </summary>
         Public Property PCDVisiblityToggle() As Boolean
             Get
-                Dim isPCDVisible As Boolean = False
                 If PCD IsNot Nothing Then
-                    Return (PCD.Visible())
+                    Return PCD.Visible
                 End If
-                Return (isPCDVisible)
+                Return False
 
             End Get
             Set(ByVal value As Boolean)
